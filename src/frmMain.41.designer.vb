@@ -1,0 +1,66 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControlDispositivosMMB02 As System.Windows.Forms.TabControl
+    Friend WithEvents tabMmb02_RadioICM As System.Windows.Forms.TabPage
+    Friend WithEvents tabMMB02_Ais As System.Windows.Forms.TabPage
+    Friend WithEvents tabMMB02_GPS As System.Windows.Forms.TabPage
+    Friend WithEvents tabMMB02_Gsm1 As System.Windows.Forms.TabPage
+    Friend WithEvents tabMMB02_Gsm2 As System.Windows.Forms.TabPage
+    Friend WithEvents chkmmbDispositivosLAN As System.Windows.Forms.CheckBox
+    Friend WithEvents chkmmbDispositivosGSM2 As System.Windows.Forms.CheckBox
+    Friend WithEvents nudmmbMaxSMSxdiaGSM1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblmmbMaxSMSxdiaGSM1 As System.Windows.Forms.Label
+    Friend WithEvents txtmmbCentroControl1GSM1 As System.Windows.Forms.TextBox
+    Friend WithEvents lblmmbCentroControl1GSM1 As System.Windows.Forms.Label
+    Friend WithEvents txtmmbCentroControl2GSM1 As System.Windows.Forms.TextBox
+    Friend WithEvents lblmmbCentroControl2GSM1 As System.Windows.Forms.Label
+    Friend WithEvents txtmmbDireccionGPRS2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtmmbDNS2_d_2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblmmbDireccionGPRS2 As System.Windows.Forms.Label
+    Friend WithEvents lblmmbPIN2 As System.Windows.Forms.Label
+    Friend WithEvents lblmmbPuertoGPRS2 As System.Windows.Forms.Label
+    Friend WithEvents txtmmbDNS2_c_2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtmmbClaveGPRS2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblmmbPUK2 As System.Windows.Forms.Label
+    Friend WithEvents lblmmbClaveGPRS2 As System.Windows.Forms.Label
+    Friend WithEvents txtmmbDNS2_b_2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtmmbCentroControl2GSM2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtmmbCentroControl1GSM2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtmmbUsuarioGPRS2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblmmbCentroControl2GSM2 As System.Windows.Forms.Label
+    Friend WithEvents lblmmbCentroControl1GSM2 As System.Windows.Forms.Label
+    Friend WithEvents lblmmbUsuarioGPRS2 As System.Windows.Forms.Label
+    Friend WithEvents nudmmbPuertoGPRS2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtmmbDNS2_a_2 As System.Windows.Forms.TextBox
+    Friend WithEvents cmbmmbTipoConexionGRPS2 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtmmbAPN2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblmmbTipoConexionGRPS2 As System.Windows.Forms.Label
+    Friend WithEvents cmbmmbModoConexionGPRS2 As System.Windows.Forms.ComboBox
+    Friend WithEvents lblmmbAPN2 As System.Windows.Forms.Label
+    Friend WithEvents lblmmbModoConexionGPRS2 As System.Windows.Forms.Label
+    Friend WithEvents lblmmbDNS2_2 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox38 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkmmbGSM850_2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkmmbGSM900_2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkmmbDCS1800_2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkmmbPCS1800_2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkmmbPCS1900_2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkmmbAutobanda2 As System.Windows.Forms.CheckBox
+    Friend WithEvents nudmmbMaxSMSxdiaGSM2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudmmbMinSinClienteGPRS2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtmmbDNS1_d_2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblmmbMinSinClienteGPRS2Min As System.Windows.Forms.Label
+    Friend WithEvents lblmmbMaxSMSxdiaGSM2 As System.Windows.Forms.Label
+    Friend WithEvents lblmmbDNS1_2 As System.Windows.Forms.Label
+    Friend WithEvents lblmmbMinSinClienteGPRS2 As System.Windows.Forms.Label
+    Friend WithEvents txtmmbDNS1_c_2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtmmbDNS1_a_2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtmmbDNS1_b_2 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox39 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkmmbTXsmsCControl2_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkmmbTXsmsCControl1_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox40 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkmmbTXsmsCControl2_2 As System.Windows.Forms.CheckBox
+
+End Class
