@@ -1094,7 +1094,7 @@ Partial Module ModComun
         frmMain.ComboBox9.Text = mvarCadenasRecursos(441)
         frmMain.lbltrnsPuertoIridium.Text = mvarCadenasRecursos(442)
         frmMain.lblmmbPuertoIridium.Text = mvarCadenasRecursos(442)
-        frmMain.lblmmbPuertoMidavo.Text = mvarCadenasRecursos(443)
+        frmMain.lblmmbPuertoAimar.Text = mvarCadenasRecursos(443)
         frmMain.lbltrnsPuertoGPRS.Text = mvarCadenasRecursos(444)
         frmMain.lblmmbPuertoGPRS1.Text = mvarCadenasRecursos(444)
         frmMain.lblmmbPuertoGPRS2.Text = mvarCadenasRecursos(444)

@@ -130,7 +130,7 @@ Module Mod_ProcesarEntradas
 
                         Case 14
                             ' The message box is modal and blocks this call until it is closed.
-                            MsgBox(mvarCadenasRecursos.Item(1071), MsgBoxStyle.Critical, "Error")
+                            MsgBox(mvarCadenasRecursos(1071), MsgBoxStyle.Critical, "Error")
                             Exit Sub
                         Case 15
                             LastTramaConfActualizacionParametrosTRNS = trama

@@ -1168,11 +1168,11 @@ Module Mod_TRNS_LeerParametros
                 Dim byte0 As String = IntegerToBinaryString(CInt(tramaConfLeer(6)))
                 If CharAt(byte0, 7) = "0" Then
                     frmMain.cmbtrnsMesAdelanto.Visible = False
-                    frmMain.lblMesAdelantoHora.Visible = False
+                    frmMain.lbltrnsMesAdelantoHora.Visible = False
 
                 Else
                     frmMain.cmbtrnsMesAdelanto.Visible = True
-                    frmMain.lblMesAdelantoHora.Visible = True
+                    frmMain.lbltrnsMesAdelantoHora.Visible = True
                 End If
                 If CharAt(byte0, 6) = "0" Then
                     frmMain.cmbtrnsMesAtraso.Visible = False
@@ -1739,7 +1739,7 @@ Module Mod_TRNS_LeerParametros
             frmMain.txttrnsDesvioMinutos.Visible = visible
             frmMain.lbltrnsDesvioHorario.Visible = visible
             frmMain.cmbtrnsMesAdelanto.Visible = visible
-            frmMain.lblMesAdelantoHora.Visible = visible
+            frmMain.lbltrnsMesAdelantoHora.Visible = visible
             frmMain.cmbtrnsMesAtraso.Visible = visible
             frmMain.lbltrnsMesAtrasoHora.Visible = visible
             frmMain.txttrnsPassBaliza.Visible = visible

@@ -189,6 +189,15 @@ Partial Public Class frmMain
 
     End Function
 
+    Public Enum TipoConexion
+        COM = 0
+        TCPIP = 1
+    End Enum
+
+    Private tcpClnt As System.Net.Sockets.TcpClient
+    Private Stm As System.Net.Sockets.NetworkStream
+    Private tcpThd As Threading.Thread
+
     ' tcp client
     Public Function ConectarTcp(ByVal IpHost As String, ByVal PuertoHost As Integer) As Boolean
         Try
@@ -326,7 +335,7 @@ Partial Public Class frmMain
 
     End Function
 
-    Private Sub WinSockCliente_DatosRecibidos(datos As String)
+    Private Sub WinSockCliente_DatosRecibidos(datos As String) Handles Me.DatosRecibidos
         ' Called off the UI thread, the frame is queued to the UI thread with BeginInvoke. That
         ' call does not wait, so the caller continues before the frame is processed.
         If Me.InvokeRequired Then

@@ -95,15 +95,15 @@ Partial Public Class frmMain
                         jrbTelemandoSinNotificacion.Checked = False
                     Else
                         mostrarBarraProgreso(False)
-                        MsgBox(mvarCadenasRecursos.Item(1018), MsgBoxStyle.Critical, "Error")
+                        MsgBox(mvarCadenasRecursos(1018), MsgBoxStyle.Critical, "Error")
                     End If
                 Else
                     mostrarBarraProgreso(False)
-                    MsgBox(mvarCadenasRecursos.Item(1017), MsgBoxStyle.Critical, "Error")
+                    MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Critical, "Error")
                 End If
             Else
                 mostrarBarraProgreso(False)
-                MsgBox(mvarCadenasRecursos.Item(1003), MsgBoxStyle.Critical, "Error")
+                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Critical, "Error")
             End If
             ' The progress bar is hidden on every path, including after a successful send.
             mostrarBarraProgreso(False)
@@ -129,9 +129,9 @@ Partial Public Class frmMain
     Private Sub btnEscribirMemoriaRadio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEscribirMemoriaRadio.Click
         Try
             If PuertoConectado = False Then
-                MsgBox(mvarCadenasRecursos.Item(1003), MsgBoxStyle.Information, "Error")
+                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
             Else
-                If MsgBox(mvarCadenasRecursos.Item(1023), MsgBoxStyle.YesNo, mvarCadenasRecursos.Item(1007)) = MsgBoxResult.No Then
+                If MsgBox(mvarCadenasRecursos(1023), MsgBoxStyle.YesNo, mvarCadenasRecursos(1007)) = MsgBoxResult.No Then
                     Exit Sub
                 End If
                 ' Column 0 holds the row address and columns 1 to 16 hold the 16 bytes of that
@@ -141,10 +141,10 @@ Partial Public Class frmMain
                     For y = 1 To 16 'empezamos por la segunda columna porque la primera es la direccion
                         If IsNumeric(dgvMemoriaRadio.Item(y, i).Value) = False Then
                             ' The row and column reported are the zero-based loop indexes i and y.
-                            MsgBox(mvarCadenasRecursos.Item(1024) & " " & i & " " & mvarCadenasRecursos.Item(1025) & " " & y, , )
+                            MsgBox(mvarCadenasRecursos(1024) & " " & i & " " & mvarCadenasRecursos(1025) & " " & y, , )
                             Exit Sub
                         ElseIf CInt(dgvMemoriaRadio.Item(y, i).Value) > 255 Then
-                            MsgBox(mvarCadenasRecursos.Item(1024) & " " & i & " " & mvarCadenasRecursos.Item(1025) & " " & y & mvarCadenasRecursos.Item(1026), , )
+                            MsgBox(mvarCadenasRecursos(1024) & " " & i & " " & mvarCadenasRecursos(1025) & " " & y & mvarCadenasRecursos(1026), , )
                             Exit Sub
                         End If
                     Next
@@ -152,7 +152,7 @@ Partial Public Class frmMain
                 mostrarBarraProgreso(True)
                 MTU300_EscribirMemoriaRadio()
                 mostrarBarraProgreso(False)
-                MsgBox(mvarCadenasRecursos.Item(1027), MsgBoxStyle.Information)
+                MsgBox(mvarCadenasRecursos(1027), MsgBoxStyle.Information)
                 ' The confirm button is enabled only after the write call returns without an
                 ' exception.
                 btnConfirmarConfiguracionRadio.Enabled = True
@@ -165,7 +165,7 @@ Partial Public Class frmMain
 
         Try
             If PuertoConectado = False Then
-                MsgBox(mvarCadenasRecursos.Item(1003), MsgBoxStyle.Information, "Error")
+                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
             Else
                 ' The grid is rebuilt before each read as eight rows of 16 bytes. The rows start
                 ' at 0x1F00 and step by 0x10, covering 0x1F00 to 0x1F7F, which is 128 bytes.
@@ -188,7 +188,7 @@ Partial Public Class frmMain
     Private Sub btnLeerCalibracionRadio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeerCalibracionRadio.Click
         Try
             If PuertoConectado = False Then
-                MsgBox(mvarCadenasRecursos.Item(1003), MsgBoxStyle.Information, "Error")
+                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
             Else
                 dgvCalibracionRadio.Rows.Clear()
                 ' The calibration area is seven rows, 0x1F80 to 0x1FEF, which is 112 bytes. Cells
@@ -211,20 +211,20 @@ Partial Public Class frmMain
     Private Sub btnEscribirCalibracionRadio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEscribirCalibracionRadio.Click
         Try
             If PuertoConectado = False Then
-                MsgBox(mvarCadenasRecursos.Item(1003), MsgBoxStyle.Information, "Error")
+                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
             Else
                 ' This uses the same validation as the memory write, with its own confirmation
                 ' prompt.
-                If MsgBox(mvarCadenasRecursos.Item(1028), MsgBoxStyle.YesNo, mvarCadenasRecursos.Item(1007)) = MsgBoxResult.No Then
+                If MsgBox(mvarCadenasRecursos(1028), MsgBoxStyle.YesNo, mvarCadenasRecursos(1007)) = MsgBoxResult.No Then
                     Exit Sub
                 End If
                 For i = 0 To dgvCalibracionRadio.Rows.Count - 1
                     For y = 1 To 16
                         If IsNumeric(dgvCalibracionRadio.Item(y, i).Value) = False Then
-                            MsgBox(mvarCadenasRecursos.Item(1024) & " " & i & " " & mvarCadenasRecursos.Item(1025) & " " & y, , )
+                            MsgBox(mvarCadenasRecursos(1024) & " " & i & " " & mvarCadenasRecursos(1025) & " " & y, , )
                             Exit Sub
                         ElseIf CInt(dgvCalibracionRadio.Item(y, i).Value) > 255 Then
-                            MsgBox(mvarCadenasRecursos.Item(1024) & " " & i & " " & mvarCadenasRecursos.Item(1025) & " " & y & mvarCadenasRecursos.Item(1026), , )
+                            MsgBox(mvarCadenasRecursos(1024) & " " & i & " " & mvarCadenasRecursos(1025) & " " & y & mvarCadenasRecursos(1026), , )
                             Exit Sub
                         End If
                     Next
@@ -232,7 +232,7 @@ Partial Public Class frmMain
                 mostrarBarraProgreso(True)
                 MTU300_EscribirCalibracionRadio()
                 mostrarBarraProgreso(False)
-                MsgBox(mvarCadenasRecursos.Item(1027), MsgBoxStyle.Information)
+                MsgBox(mvarCadenasRecursos(1027), MsgBoxStyle.Information)
                 ' Calibration confirmation becomes available only after a calibration write
                 ' completes.
                 btnConfirmarCalibracionRadio.Enabled = True
@@ -245,7 +245,7 @@ Partial Public Class frmMain
     Private Sub btnConfirmarConfiguracionRadio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConfirmarConfiguracionRadio.Click
         Try
             If PuertoConectado = False Then
-                MsgBox(mvarCadenasRecursos.Item(1003), MsgBoxStyle.Critical, "Error")
+                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
             Dim MensajeNombre As String = ""
@@ -273,7 +273,7 @@ Partial Public Class frmMain
     Private Sub btnConfirmarCalibracionRadio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConfirmarCalibracionRadio.Click
         Try
             If PuertoConectado = False Then
-                MsgBox(mvarCadenasRecursos.Item(1003), MsgBoxStyle.Critical, "Error")
+                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
             Dim MensajeNombre As String = ""
@@ -299,7 +299,7 @@ Partial Public Class frmMain
     Private Sub btnLeerMemoriaRadioCoordinador_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeerMemoriaRadioCoordinador.Click
         Try
             If PuertoConectado = False Then
-                MsgBox(mvarCadenasRecursos.Item(1003), MsgBoxStyle.Information, "Error")
+                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
             Else
                 dgvMemoriaRadioCoordinador.Rows.Clear()
                 ' The coordinator memory grid uses the same eight-row layout and addresses as the
@@ -326,21 +326,21 @@ Partial Public Class frmMain
     Private Sub btnEscribirCalibracionRadioCoordinador_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEscribirMemoriaRadioCoordinador.Click
         Try
             If PuertoConectado = False Then
-                MsgBox(mvarCadenasRecursos.Item(1003), MsgBoxStyle.Information, "Error")
+                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
 
             Else
                 ' Prompt 1029 is the coordinator's confirmation text. The checks below match those
                 ' for the unit's grids.
-                If MsgBox(mvarCadenasRecursos.Item(1029), MsgBoxStyle.YesNo, mvarCadenasRecursos.Item(1007)) = MsgBoxResult.No Then
+                If MsgBox(mvarCadenasRecursos(1029), MsgBoxStyle.YesNo, mvarCadenasRecursos(1007)) = MsgBoxResult.No Then
                     Exit Sub
                 End If
                 For i = 0 To dgvMemoriaRadioCoordinador.Rows.Count - 1
                     For y = 1 To 16
                         If IsNumeric(dgvMemoriaRadioCoordinador.Item(y, i).Value) = False Then
-                            MsgBox(mvarCadenasRecursos.Item(1024) & " " & i & " " & mvarCadenasRecursos.Item(1025) & " " & y, , )
+                            MsgBox(mvarCadenasRecursos(1024) & " " & i & " " & mvarCadenasRecursos(1025) & " " & y, , )
                             Exit Sub
                         ElseIf CInt(dgvMemoriaRadioCoordinador.Item(y, i).Value) > 255 Then
-                            MsgBox(mvarCadenasRecursos.Item(1024) & " " & i & " " & mvarCadenasRecursos.Item(1025) & " " & y & " " & mvarCadenasRecursos.Item(1026), , )
+                            MsgBox(mvarCadenasRecursos(1024) & " " & i & " " & mvarCadenasRecursos(1025) & " " & y & " " & mvarCadenasRecursos(1026), , )
                             Exit Sub
                         End If
                     Next
@@ -348,7 +348,7 @@ Partial Public Class frmMain
                 mostrarBarraProgreso(True)
                 TRNS_EscribirMemoriaRadio()
                 mostrarBarraProgreso(False)
-                MsgBox(mvarCadenasRecursos.Item(1027), MsgBoxStyle.Information)
+                MsgBox(mvarCadenasRecursos(1027), MsgBoxStyle.Information)
                 ' Coordinator memory confirmation becomes available only after this write
                 ' completes.
                 btnConfirmarConfiguracionRadioCoordinador.Enabled = True
@@ -360,7 +360,7 @@ Partial Public Class frmMain
     Private Sub btnConfirmarConfiguracionRadioCoordinador_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConfirmarConfiguracionRadioCoordinador.Click
         Try
             If PuertoConectado = False Then
-                MsgBox(mvarCadenasRecursos.Item(1003), MsgBoxStyle.Information)
+                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information)
                 Exit Sub
             End If
             Dim VectorTramas(0) As String
@@ -380,7 +380,7 @@ Partial Public Class frmMain
     Private Sub btnConfirmarCalibracionRadioCoordinador_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConfirmarCalibracionRadioCoordinador.Click
         Try
             If PuertoConectado = False Then
-                MsgBox(mvarCadenasRecursos.Item(1003), MsgBoxStyle.Information)
+                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information)
                 Exit Sub
             End If
             Dim VectorTramas(0) As String
@@ -398,7 +398,7 @@ Partial Public Class frmMain
 
         Try
             If PuertoConectado = False Then
-                MsgBox(mvarCadenasRecursos.Item(1003), MsgBoxStyle.Information, "Error")
+                MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Information, "Error")
             Else
                 dgvCalibracionRadioCoordinador.Rows.Clear()
                 ' The coordinator calibration grid matches the unit's: seven rows from 0x1F80,

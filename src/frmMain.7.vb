@@ -92,14 +92,14 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub frmMain_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub frmMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' The port is closed before End because End stops the process at once, with no further
         ' events or cleanup.
         ComActivo.Close()
         End
     End Sub
 
-    Private Sub frmMain_Load(sender As Object, e As EventArgs)
+    Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Listar puertos com del sistema
         For Each sp As String In My.Computer.Ports.SerialPortNames
             ' Ports are listed once at load, so a port plugged in later does not appear until
@@ -112,7 +112,7 @@ Partial Public Class frmMain
         Dim idiomaCargado As String
         ' Reads the saved language name from the VB program settings in the registry, with
         ' "Español" used when nothing was saved.
-        idiomaCargado = GetSetting("TecnoTransceiver", "Config", "Leng", "Español")
+        idiomaCargado = GetSetting("VelvirexTransceiver", "Config", "Leng", "Español")
         listaIdiomasDisponible = ExtraerNombresArchivos(My.Application.Info.DirectoryPath & "\lang\", "*.lng", False)
         ' When no language list comes back, no language menu is built and no language file is
         ' loaded.

@@ -67,10 +67,10 @@ Partial Public Class frmMain
 
             ' The saved "Com" value is an item index, not a port name. It is converted to Integer
             ' and must be a valid index in JCBoxComs.
-            JCBoxComs.SelectedIndex = GetSetting("VelvirexTransceiver", "Config", "Com", "")
+            JCBoxComs.SelectedIndex = GetSetting("VelvirexTransceiver", "Config", "Com", "-1")
             ' The saved port must lie within the control's Minimum and Maximum, or assigning Value
             ' throws.
-            Me.nudConexionPuerto.Value = CInt(GetSetting("VelvirexTransceiver", "Config", "PuertoTCP", ""))
+            Me.nudConexionPuerto.Value = CInt(GetSetting("VelvirexTransceiver", "Config", "PuertoTCP", "0"))
             cboxListaIPsFavoritas.Text = GetSetting("VelvirexTransceiver", "Config", "DirTCP", "")
 
             ' Only "TCPIP" or "COM" select a radio button. Any other value leaves both as the
