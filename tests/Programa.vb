@@ -42,6 +42,42 @@ Public NotInheritable Class Programa
         If ventana IsNot Nothing AndAlso ventana.Visible Then listo.Set() Else ventana = Nothing
     End Sub
 
+    Private Shared dispositivo As DeviceStub.Dispositivo
+
+    ''' <summary>The device stand-in of stubs/, started once on a free loopback port.</summary>
+    Public Shared ReadOnly Property Equipo As DeviceStub.Dispositivo
+        Get
+            SyncLock respuestas
+                If dispositivo Is Nothing Then
+                    dispositivo = New DeviceStub.Dispositivo()
+                    dispositivo.Start(0, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "dispositivos.txt"))
+                End If
+            End SyncLock
+            Return dispositivo
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Connects the program to the stand-in as a user does on the Configuración tab (TCP,
+    ''' 127.0.0.1, its port), with one try a frame and short timeouts.
+    ''' </summary>
+    Public Shared Sub Conectar()
+        Dim puerto = Equipo.Puerto
+        Ui(Sub()
+               Dim f = Formulario
+               f.nudMaxReintentos.Value = 1
+               f.nudTimeOutCable.Value = 1500
+               f.nudtimeOutRadio.Value = 1500
+               If Global.Transceiver.Mod_TRNS_Main.PuertoConectado Then Return
+               f.TabControlPrincipal.SelectedTab = f.tabConfiguracion
+               f.rbnConexionTCP.Checked = True
+               f.cboxListaIPsFavoritas.Text = "127.0.0.1"
+               f.nudConexionPuerto.Value = puerto
+               f.btnConectar.PerformClick()
+           End Sub)
+        Assert.True(Ui(Function() Global.Transceiver.Mod_TRNS_Main.PuertoConectado), "Sin conexión: " & String.Join(" | ", Mensajes))
+    End Sub
+
     ''' <summary>Runs a step on the program's thread and returns when it (and any dialog) ended.</summary>
     Public Shared Sub Ui(paso As Action)
         Formulario.Invoke(paso)
@@ -53,8 +89,8 @@ Public NotInheritable Class Programa
 
     ''' <summary>
     ''' Queues the answers for the next dialogs, in order: a MsgBoxResult for a message box, a
-    ''' String for an input box or a file dialog's file name. With no answer queued a message box
-    ''' gets OK (or Yes) and an input box or file dialog is cancelled.
+    ''' String for an input box or a file dialog's file name. A dialog whose kind of answer is not
+    ''' next in the queue gets OK (or Yes) for a message box, Cancel otherwise.
     ''' </summary>
     Public Shared Sub Responder(ParamArray valores() As Object)
         SyncLock respuestas
@@ -66,13 +102,18 @@ Public NotInheritable Class Programa
         End SyncLock
     End Sub
 
+    ' Takes the next queued answer when it is of the kind the dialog wants.
+    Private Shared Function Siguiente(Of T)() As Object
+        SyncLock respuestas
+            If respuestas.Count > 0 AndAlso TypeOf respuestas.Peek() Is T Then Return respuestas.Dequeue()
+        End SyncLock
+        Return Nothing
+    End Function
+
     Private Shared Sub ContestarDialogos(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
             If TypeOf f Is Transceiver.frmMain OrElse Not f.Visible OrElse Not f.Modal Then Continue For
-            Dim respuesta As Object = Nothing
-            SyncLock respuestas
-                If respuestas.Count > 0 Then respuesta = respuestas.Dequeue()
-            End SyncLock
+            Dim dialogo = TryCast(f.GetType().GetField("owner", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(f), FileDialog)
             If TypeOf f Is Transceiver.AcercaDe Then
                 f.Close()
             ElseIf f.GetType().Name = "MessageBoxForm" Then
@@ -81,12 +122,24 @@ Public NotInheritable Class Programa
                 SyncLock respuestas
                     Mensajes.Add(texto)
                 End SyncLock
+                Dim respuesta = Siguiente(Of MsgBoxResult)()
                 Dim buscado As DialogResult = If(respuesta Is Nothing, DialogResult.OK, CType(CInt(respuesta), DialogResult))
                 Dim botones = Todos(f).OfType(Of Button)().ToList()
                 Dim boton = botones.FirstOrDefault(Function(b) b.DialogResult = buscado)
                 If boton Is Nothing AndAlso respuesta Is Nothing Then boton = botones.FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes)
                 If boton IsNot Nothing Then boton.PerformClick() Else f.DialogResult = buscado
+            ElseIf dialogo IsNot Nothing Then
+                ' Mono's own file dialog: the name goes in its file-name box, then Open / Save.
+                Dim campo = Function(n As String) GetType(FileDialog).GetField(n, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(dialogo)
+                Dim respuesta = Siguiente(Of String)()
+                If respuesta Is Nothing Then
+                    CType(campo("cancelButton"), Button).PerformClick()
+                Else
+                    CType(campo("fileNameComboBox"), ComboBox).Text = CStr(respuesta)
+                    CType(campo("openSaveButton"), Button).PerformClick()
+                End If
             Else
+                Dim respuesta = Siguiente(Of String)()
                 Dim caja = Todos(f).OfType(Of TextBox)().FirstOrDefault()
                 If respuesta IsNot Nothing AndAlso caja IsNot Nothing Then caja.Text = CStr(respuesta)
                 Dim boton = Todos(f).OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = If(respuesta Is Nothing, DialogResult.Cancel, DialogResult.OK))
