@@ -236,7 +236,7 @@ Partial Public Class frmMain
                         ' the next logged line calls this handler again and repeats the prompt.
                         RutaFicheroLog = SaveFileDialog1.FileName
                     Else
-                        chkActivarLog.Checked = False
+                        chkAlmacenarEnFichero.Checked = False
                     End If
                 End If
             End If
