@@ -533,7 +533,7 @@ Partial Public Class frmMain
             ' The loop only reaches attached pages, so pages hidden through the menu are not
             ' cleared.
             For Each tab In TabControlPrincipal.TabPages
-                If tab.Name <> "tabTelemando" And tab.Name <> "tabFirmware" And tab.Name <> "tabConfiguracion" Then Borrar_Formulario(tab)
+                If tab.Name <> "tabTelemando" And tab.Name <> "TabFirmware" And tab.Name <> "tabConfiguracion" Then Borrar_Formulario(tab)
             Next
 
             ' Position 5 holds the resource text 262, so the S numbering continues at

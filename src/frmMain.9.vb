@@ -312,7 +312,7 @@ Partial Public Class frmMain
                 cmbEstadoRegistroBalizas.Items.Clear()
                 cmbMMBEstadoRegistroBalizas.Items.Clear()
                 For Each mvarTab As TabPage In TabControlPrincipal.TabPages
-                    If mvarTab.Name <> "tabTelemando" And mvarTab.Name <> "tabFirmware" And mvarTab.Name <> "tabConfiguracion" And mvarTab.Name <> "TabInfoMensaje6" And mvarTab.Name <> "TabInfoMensaje8" And mvarTab.Name <> "TabInfoMensaje21" Then
+                    If mvarTab.Name <> "tabTelemando" And mvarTab.Name <> "TabFirmware" And mvarTab.Name <> "tabConfiguracion" And mvarTab.Name <> "TabInfoMensaje6" And mvarTab.Name <> "TabInfoMensaje8" And mvarTab.Name <> "TabInfoMensaje21" Then
                         Borrar_Formulario(mvarTab)
                     End If
                 Next
