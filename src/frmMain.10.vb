@@ -17,7 +17,7 @@ Partial Public Class frmMain
 
             ' Splitting on a single space keeps an empty entry between consecutive spaces, so
             ' every index below counts those empty entries too.
-            Dim partesDeLaTrama() As String = Split(tramaEthernet, " ")
+            Dim partesDeLaTrama() As String = Split(tramaEthernet.Trim(vbCrLf.ToCharArray()), " ")
             ' Only this length check guards the indices. Any later index past the end of the array
             ' throws, and the Catch returns an empty string.
             If partesDeLaTrama.Length <= 5 Then Return ""
@@ -135,6 +135,8 @@ Partial Public Class frmMain
                     TRAMAformateada = TRAMAformateada & partesDeLaTrama(32) & ","
                     TRAMAformateada = TRAMAformateada & partesDeLaTrama(33) & ","
                     TRAMAformateada = TRAMAformateada & partesDeLaTrama(34) & ","
+                    TRAMAformateada = TRAMAformateada & CheckSum(TRAMAformateada)
+                    Return TRAMAformateada
 
                 Case Else ' MT300 o MMB01 o TCP 
                     ' $MT300,01,,3081 302021,2804118,000,N,00417.4709,E,00331.5388,00080,000,27,7728,063.0,000,00000,160
@@ -167,13 +169,10 @@ Partial Public Class frmMain
                     TRAMAformateada = TRAMAformateada & partesDeLaTrama(21) & "," ' global 7
                     TRAMAformateada = TRAMAformateada & "000,"  ' no hay Global 8 y 9 en el caso de esta trama
                     TRAMAformateada = TRAMAformateada & partesDeLaTrama(22) & ","  ' global 10
-                    ' Convert.ToInt16 reads this digit string as a decimal number, not as binary.
-                    ' So "00000101" becomes 101 and the leading zeros drop. A string starting with
-                    ' 1 is at least 10000000, which is above the Int16 limit of 32767; the
-                    ' exception sends the whole call to the Catch, which returns an empty string.
+                    ' The eight binary digits are read in base 2, so "10000101" gives 133.
                     Dim global11 As String = Convert.ToString(CInt(partesDeLaTrama(23)), 2).PadLeft(7, "0")
                     global11 = CharAt(baliza8bit, 4) & global11
-                    TRAMAformateada = TRAMAformateada & Convert.ToInt16(global11) & ","
+                    TRAMAformateada = TRAMAformateada & Convert.ToInt16(global11, 2) & ","
                     TRAMAformateada = TRAMAformateada & partesDeLaTrama(24) & ","
                     TRAMAformateada = TRAMAformateada & partesDeLaTrama(25)
                     ' The checksum is appended with no separator after the text it was computed
