@@ -379,7 +379,7 @@ Partial Module ModComun
         frmMain.Label454.Text = mvarCadenasRecursos(129)
         frmMain.Label6.Text = mvarCadenasRecursos(130)
         frmMain.lblTipoDispositivoRadiocraft.Text = mvarCadenasRecursos(131)
-        frmMain.btnConectar.Text = mvarCadenasRecursos(132)
+        frmMain.btnConectar.Text = mvarCadenasRecursos(If(PuertoConectado, 623, 132))
         frmMain.rbnConexionCOM.Text = mvarCadenasRecursos(133)
         ' Entry 134 is shared by six RS232 / direct-connection check boxes. chkmmbConexionRS232
         ' reads the separate entry 135.
