@@ -71,7 +71,7 @@ Partial Public Class frmMain
 
     Private Sub BtnCerrar_Click(sender As Object, e As EventArgs) Handles btnCerrar2.Click
         Try
-            Me.Dispose()
+            Me.Close()
             Application.Exit()
         Catch ex As Exception
             Me.Dispose()
