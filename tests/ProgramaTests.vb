@@ -226,7 +226,6 @@ Public Class ProgramaTests
                         Assert.Equal(-1, f.cmbmmbPotenciaRadio.SelectedIndex)
                         Assert.Equal("firmware.mot", f.txtRutaFicheroFirmware.Text)
                         f.TabFirmware.Parent = Nothing
-                        f.nudmmbMaximaTemperatura.Value = 7
                         etiqueta.Text = "?"
                         f.TabControlPrincipal.SelectedTab = f.tabConfiguracion
                     End Sub)
@@ -239,8 +238,14 @@ Public Class ProgramaTests
                         Assert.True(f.chkmmbDispositivosIridium.Checked)
                         Assert.True(f.rbnmmbEntradaAnal1_Corriente.Checked)
                         Assert.Equal(2, f.cmbmmbPotenciaRadio.SelectedIndex)
-                        Assert.Equal(45D, f.nudmmbMaximaTemperatura.Value)
+                        Assert.Equal("45", f.nudmmbMaximaTemperatura.Text)
                         Assert.Equal(textoEtiqueta, etiqueta.Text)
+                        f.nudmmbMaximaTemperatura.Value = 7
+                    End Sub)
+        Programa.Responder(fichero)
+        Programa.Ui(Sub()
+                        f.mnuAbrir.PerformClick()
+                        Assert.Equal(45D, f.nudmmbMaximaTemperatura.Value)
                     End Sub)
         Assert.Empty(Programa.Mensajes)
     End Sub
@@ -397,8 +402,9 @@ Public Class ProgramaTests
         End Select
     End Sub
 
-    ' Closing the progress panel while the coordinator's reset waits for an answer that never
-    ' comes ends the wait at once, with no timeout message.
+    ' Closing the progress panel while an ER remote command waits for an answer that never comes
+    ' (the MMB01 beacon BOYA3 does not answer code 05) ends the wait at once, with no timeout
+    ' message.
     <Fact>
     Public Sub A10_Cerrar_el_panel_de_progreso_aborta_la_espera()
         Dim f = Programa.Formulario
@@ -406,16 +412,20 @@ Public Class ProgramaTests
         Programa.Responder()
         Dim tiempo = Diagnostics.Stopwatch.StartNew()
         Programa.Ui(Sub()
-                        f.nudTimeOutCable.Value = 8000
-                        f.TabControlPrincipal.SelectedTab = f.tabCoordinador
+                        f.nudtimeOutRadio.Value = 8000
+                        f.TabControlPrincipal.SelectedTab = f.tabTelemando
+                        f.chkConexionDirectaTelemando.Checked = False
+                        f.txtTelemandoNombre.Text = "BOYA3"
+                        f.txtTelemandoNumero.Text = "3"
+                        f.jrbTelemandoSD1ON.Checked = True
                         Dim reloj As New Windows.Forms.Timer With {.Interval = 300}
                         AddHandler reloj.Tick, Sub()
                                                    reloj.Stop()
                                                    f.btnCerrarBarraProgreso.PerformClick()
                                                End Sub
                         reloj.Start()
-                        f.btnResetCoordinador.PerformClick()
-                        f.nudTimeOutCable.Value = 1500
+                        f.btnTelemandoEnviar_MTU300.PerformClick()
+                        f.nudtimeOutRadio.Value = 1500
                     End Sub)
         Assert.True(tiempo.ElapsedMilliseconds < 4000, tiempo.ElapsedMilliseconds & " ms")
         Assert.Empty(Programa.Mensajes)
