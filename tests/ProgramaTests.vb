@@ -326,7 +326,7 @@ Public Class ProgramaTests
         Programa.Ui(Sub()
                         f.chkProcesarTramasEstadoEthernet.Checked = False
                         f.AnalizarDatosDeEntradaCOMoTCP("+CMGR=1" & vbCrLf & LineaEthernet("MT300", "8101", 29) & vbCrLf)
-                        Assert.DoesNotContain("8101", Numeros(f.dgvEstado))
+                        Assert.DoesNotContain(f.dgvEstado.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells("colNum").Value) = "8101")
                         f.chkProcesarTramasEstadoEthernet.Checked = True
                         f.AnalizarDatosDeEntradaCOMoTCP("+CMGR=1" & vbCrLf & LineaEthernet("MT300", "8101", 29) & vbCrLf)
                         f.AnalizarDatosDeEntradaCOMoTCP("+CMGR=2" & vbCrLf & LineaEthernet("MMB02", "8102", 35) & vbCrLf)
@@ -334,14 +334,12 @@ Public Class ProgramaTests
                         Dim fila = f.dgvEstado.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("colNum").Value) = "8101")
                         Assert.Equal("15-06-24 - 12:30:00", fila.Cells("colFechaHora").Value)
                         Assert.Equal(" - 5 ºC", fila.Cells("colTemp").Value)
-                        Assert.Contains("8102", Numeros(f.dgvMMBEstado))
+                        Dim filaMMB = f.dgvMMBEstado.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("colNum").Value) = "8102")
+                        f.dgvEstado.Rows.Remove(fila)
+                        f.dgvMMBEstado.Rows.Remove(filaMMB)
                     End Sub)
         Assert.Empty(Programa.Mensajes)
     End Sub
-
-    Private Shared Function Numeros(rejilla As DataGridView) As IEnumerable(Of String)
-        Return rejilla.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("colNum").Value)).ToList()
-    End Function
 
     ''' <summary>
     ''' The reception splits what arrives into frames: two in one read, one over two reads; a
@@ -432,9 +430,10 @@ Public Class ProgramaTests
         Assert.False(Programa.Ui(Function() f.pnlBarraProgreso.Visible))
     End Sub
 
-    ' A new empty folder, as a HOME of its own or for files.
+    ' A new empty folder under this run's HOME (tests/run removes it), as a HOME of its own or
+    ' for files.
     Private Shared Function NuevaCasa() As String
-        Dim d = Path.Combine(Path.GetTempPath(), "transceiver-" & Guid.NewGuid().ToString("N"))
+        Dim d = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(d)
         Return d
     End Function
