@@ -391,7 +391,7 @@ Partial Public Class frmMain             'SEGUNDA PARTE DEL FORMULARIO
             ' The loop does not stop on a match, so the last row whose colNum equals the value
             ' wins. If no row matches, RegistroEncontrado stays -1.
             For contador = 0 To dgvEstado.Rows.Count - 1
-                If (dgvEstado("colNum", contador).Value = CStr(nudmmbAeliminar.Value)) Then
+                If (dgvEstado("colNum", contador).Value = CStr(nudMTUAeliminar.Value)) Then
                     RegistroEncontrado = contador
                 End If
 
@@ -405,8 +405,7 @@ Partial Public Class frmMain             'SEGUNDA PARTE DEL FORMULARIO
                     dgvEstado.Rows.RemoveAt(RegistroEncontrado)
                     Dim txtEliminarMMB As String
                     ' This must match the combo item format exactly, because both Contains and the
-                    ' loop below compare whole strings. The number comes from nudMTUAeliminar,
-                    ' while the grid row was matched on nudmmbAeliminar.
+                    ' loop below compare whole strings.
                     txtEliminarMMB = NombreMmb & "  -  " & mMTUstring
 
                     ' Only the first matching item is removed.
