@@ -456,7 +456,7 @@ Module Mod_TRNS_LeerParametros
                         ' characters follow from field 26.
                         tamano = tramaConfLeer(25)
                         texto = ""
-                        For i As Integer = 26 To 26 + tamano Step +1
+                        For i As Integer = 26 To 26 + tamano - 1 Step +1
                             numdec_ = CInt(tramaConfLeer(i))
                             If numdec_ > 31 And numdec_ < 127 Then
                                 texto = texto & Chr(numdec_)
