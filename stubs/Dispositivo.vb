@@ -10,6 +10,11 @@ Public Class Dispositivo
     Public Directo As Baliza
     ' Coordinator clock, as an offset from UTC set by code 23.
     Public Desfase As TimeSpan = TimeSpan.Zero
+    ' Coordinator digital outputs 1-3 ("1" on) and resets (code 19, or system command 0 of code 21),
+    ' both set by the program's remote commands; while Rechaza21 is set it refuses them (answer 9).
+    Public Salidas As String = "000"
+    Public Reinicios As Integer
+    Public Rechaza21 As Boolean
     Private escucha As TcpListener
     Private cliente As TcpClient
     Private parar As Boolean
@@ -161,10 +166,15 @@ Public Class Dispositivo
             Case 15
                 Return "MT300,15,1"
             Case 19
+                Reinicios += 1
                 Return ""
             Case 20
                 Return "MT300,20," & String.Join(",", Masc20)
             Case 21
+                If Rechaza21 Then Return "MT300,21,9"
+                Dim d As Integer = Num(f, 2)
+                If d = 0 AndAlso Campo(f, 3) = "0" Then Reinicios += 1
+                If d >= 1 AndAlso d <= 3 Then Salidas = Salidas.Remove(d - 1, 1).Insert(d - 1, Campo(f, 3))
                 Return "MT300,21,1"
             Case 23
                 Try
