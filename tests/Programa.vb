@@ -151,6 +151,8 @@ Public NotInheritable Class Programa
     ''' <summary>Ends the program's message loop once every test of the collection has run.</summary>
     Public Shared Sub Terminar()
         If hilo Is Nothing Then Return
+        ' Closing the stand-in ends the program's TCP reader thread, which would keep the run alive.
+        dispositivo?.Stop()
         Formulario.Invoke(New Action(AddressOf Application.ExitThread))
         hilo.Join(10000)
     End Sub
