@@ -657,7 +657,7 @@ Module Mod_MMB01_Main
     End Function
     ''' <summary>
     ''' Decides whether the stored reply answers the sent frame. If it does, it displays the reply
-    ''' and consumes it. Only type 1 is handled; every other type returns False.
+    ''' and consumes it. Types 1 and 12 are handled; every other type returns False.
     ''' </summary>
     Private Function MMB01_ComprobarRespuestaTrama(Trama As String, TipoTrama As Integer) As Boolean
         Try
@@ -671,7 +671,7 @@ Module Mod_MMB01_Main
             Valores = Trama.Split(",")
 
             'Si la trama enviada es de tipo baliza, estado y configuración
-            If TipoTrama = CInt("01") Then
+            If TipoTrama = CInt("01") Or TipoTrama = 12 Then
                 'Si no ha llegado el estado no tiene sentido
                 If TramaMMB01_RespuestaEstadoBaliza.Length = 0 Then Return False
                 Dim Valores2() As String

@@ -239,6 +239,10 @@ Module Mod_ProcesarEntradas
                                 Call MMB01_ProcesarEstadoBaliza(trama)
                             End If
                             Exit Sub
+                        Case 12
+                            ' The status kept in the coordinator fills the same reply as code 1.
+                            TramaMMB01_RespuestaEstadoBaliza = trama
+                            Exit Sub
                         ' Code 2 is an empty case and ends in the "sin acción asociada" log.
                         Case 2
                     End Select
