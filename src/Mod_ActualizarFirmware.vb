@@ -117,8 +117,8 @@ Module Mod_ActualizarFirmware
                     ' computed after the last line.
                     DatosFileFirmware = DatosFileFirmware & DatosSRecord
 
-                    ' Each buffer is sent under the address of the line where it started, so a
-                    ' change of address flushes it under the previous one. On the first data line
+                    ' Each buffer is sent under the address of its first byte, so a change of
+                    ' address flushes it under the previous one. On the first data line
                     ' the buffer is still empty and the send returns at once.
                     If DireccionRelativaSrecord <> DireccionRelativaSrecordOld Then
                         ' Transmitir el buffer acumulado
@@ -127,24 +127,25 @@ Module Mod_ActualizarFirmware
                         NumeroBytesFirmware = 0
                     End If
 
-                    DireccionRelativaSrecordOld = DireccionRelativaSrecord
-
                     For Byte_i = 0 To DatosSRecord.Length - 1 Step 2
                         ' Extraemos el valor de cada byte
                         ByteHex = Convert.ToInt32(DatosSRecord.Substring(Byte_i, (Byte_i + 2) - Byte_i), 16)
                         ' Pasar a un buffer que hay que enviar al transceiver por lotes
                         NumeroBytesFirmware = NumeroBytesFirmware + 1
-                        If NumeroBytesFirmware < 48 Then
-                            ' Bytes are stored as comma-led decimal text, 0x1A as ",26", so the
-                            ' buffer can be appended straight after the byte count in the frame.
-                            BufferFirmware = BufferFirmware & "," & ByteHex
-                        Else
+                        ' Bytes are stored as comma-led decimal text, 0x1A as ",26", so the
+                        ' buffer can be appended straight after the byte count in the frame.
+                        BufferFirmware = BufferFirmware & "," & ByteHex
+                        If NumeroBytesFirmware = 48 Then
                             ' Aquí ya hay suficientes bytes, enviar al transceiver el buffer con los bytes acumulados
                             TrasmitirBufferFirmware(DireccionRelativaSrecord, BufferFirmware, NumeroBytesFirmware)
+                            ' The rest of the line goes on from the byte after this frame.
+                            DireccionRelativaSrecord = DireccionRelativaSrecord + NumeroBytesFirmware
                             BufferFirmware = ""
                             NumeroBytesFirmware = 0
                         End If
                     Next
+
+                    DireccionRelativaSrecordOld = DireccionRelativaSrecord
                 End If
                 LineaSrecord = objReader.ReadLine
             End While
