@@ -176,9 +176,11 @@ Partial Public Class frmMain             'SEGUNDA PARTE DEL FORMULARIO
     End Sub
     Private Sub btnTransmitirFirmware_Click(sender As Object, e As EventArgs) Handles btnTransmitirFirmware.Click
         Transmitir_Fichero_Firmware()
+        MostrarBarraProgreso(False)
     End Sub
     Private Sub btnGrabarFirmware_Click(sender As Object, e As EventArgs) Handles btnGrabarFirmware.Click
         Grabar_Firmware_EnDispositivo()
+        MostrarBarraProgreso(False)
     End Sub
 
     Private Sub btnSaveFileMT300_Click(sender As Object, e As EventArgs) Handles btnSaveFileMT300.Click
