@@ -350,7 +350,7 @@ Partial Public Class frmMain
         Me.Close()
     End Sub
 
-    Private Sub mnuVerFabricante_Click(sender As Object, e As EventArgs)
+    Private Sub mnuVerFabricante_Click(sender As Object, e As EventArgs) Handles mnuVerFabricante.Click
         TabFirmware.Parent = TabControlPrincipal
     End Sub
     Private Sub mnuVerCoordinador_Click(sender As System.Object, e As System.EventArgs) Handles mnuVerCoordinador.Click

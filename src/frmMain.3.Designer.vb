@@ -241,7 +241,7 @@ Partial Class frmMain
         '
         'mnuVerPaneles
         '
-        Me.mnuVerPaneles.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem(){Me.mnuVerCoordinador, Me.mnuVerConfigurarMTU400, Me.mnuVerConfigurarER, Me.mnuVerEstadoER, Me.mnuVerResumenER, Me.mnuVerMMB02, Me.mnuVerEstadoMMB02, Me.mnuVerResumenMMB02, Me.mnuVerTelemando})
+        Me.mnuVerPaneles.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem(){Me.mnuVerCoordinador, Me.mnuVerConfigurarMTU400, Me.mnuVerConfigurarER, Me.mnuVerEstadoER, Me.mnuVerResumenER, Me.mnuVerMMB02, Me.mnuVerEstadoMMB02, Me.mnuVerResumenMMB02, Me.mnuVerTelemando, Me.mnuVerFabricante})
         Me.mnuVerPaneles.Name = "mnuVerPaneles"
         Me.mnuVerPaneles.Size = New System.Drawing.Size(35, 20)
         Me.mnuVerPaneles.Text = "Ver"
@@ -335,6 +335,12 @@ Partial Class frmMain
         Me.mnuVerTelemando.Size = New System.Drawing.Size(217, 22)
         Me.mnuVerTelemando.Text = "Telemando ER y MMB02"
         Me.mnuVerTelemando.ToolTipText = "Muestra u oculta la pestaña con las opciones para enviar telemandos"
+        '
+        'mnuVerFabricante
+        '
+        Me.mnuVerFabricante.Name = "mnuVerFabricante"
+        Me.mnuVerFabricante.Size = New System.Drawing.Size(217, 22)
+        Me.mnuVerFabricante.Text = "Fabricante"
         '
         'AyudaToolStripMenuItem
         '

@@ -35,6 +35,7 @@ Partial Class frmMain
     Friend WithEvents mnuVerEstadoMMB02 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuVerResumenMMB02 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuVerTelemando As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuVerFabricante As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents lblmmbCorrientePanelSolar As System.Windows.Forms.Label
     Friend WithEvents cmbmmbCorrientePanelSolar As System.Windows.Forms.ComboBox
     Friend WithEvents Label296 As System.Windows.Forms.Label

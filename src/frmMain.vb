@@ -44,6 +44,7 @@ Partial Public Class frmMain
         Me.mnuVerEstadoMMB02 = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuVerResumenMMB02 = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuVerTelemando = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuVerFabricante = New System.Windows.Forms.ToolStripMenuItem()
         Me.AyudaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.toolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
         Me.AcercadeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
