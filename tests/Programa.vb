@@ -151,6 +151,8 @@ Public NotInheritable Class Programa
     ''' <summary>Ends the program's message loop once every test of the collection has run.</summary>
     Public Shared Sub Terminar()
         If hilo Is Nothing Then Return
+        ' The program's socket reader is a foreground thread: the stand-in hangs up so it ends.
+        dispositivo?.Stop()
         Formulario.Invoke(New Action(AddressOf Application.ExitThread))
         hilo.Join(10000)
     End Sub
