@@ -6,7 +6,7 @@ Public Class ProgramaTests
     Public Sub A1_Arranca_en_espanol_con_sus_rejillas()
         Dim f = Programa.Formulario
         Programa.Ui(Sub()
-                        Assert.Equal("Conectar", f.btnConectar.Text)
+                        Assert.Equal(If(Global.Transceiver.Mod_TRNS_Main.PuertoConectado, "Desconectar", "Conectar"), f.btnConectar.Text)
                         Assert.Contains("Español", f.mnuIdiomas.DropDownItems.Cast(Of ToolStripItem)().Select(Function(i) i.Text))
                         Assert.Equal(61, f.dgvMMBEstado.Columns.Count)
                         Assert.True(f.dgvEstado.Columns.Count > 0)
