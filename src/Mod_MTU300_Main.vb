@@ -2687,7 +2687,8 @@ Module Mod_MTU300_Main
                 StrDatos(95) = imin
             End If
 
-            If frmMain.txtMTU200TmpSalida1.Visible = False Then
+            ' As with the input times: the three boxes sit on separate pages, so one shown counts for all.
+            If frmMain.txtMTU200TmpSalida1.Visible = False And frmMain.txtMTU200TmpSalida2.Visible = False And frmMain.txtMTU200TmpSalida3.Visible = False Then
                 StrNumBit = StrNumBit + "00"
                 StrDatos(96) = 0
                 StrDatos(97) = 0
@@ -2697,7 +2698,7 @@ Module Mod_MTU300_Main
                 StrDatos(96) = imin \ 256
                 StrDatos(97) = imin Mod 256
             End If
-            If frmMain.txtMTU200TmpSalida2.Visible = False Then
+            If frmMain.txtMTU200TmpSalida1.Visible = False And frmMain.txtMTU200TmpSalida2.Visible = False And frmMain.txtMTU200TmpSalida3.Visible = False Then
                 StrNumBit = StrNumBit + "00"
                 StrDatos(98) = 0
                 StrDatos(99) = 0
@@ -2707,7 +2708,7 @@ Module Mod_MTU300_Main
                 StrDatos(98) = imin \ 256
                 StrDatos(99) = imin Mod 256
             End If
-            If frmMain.txtMTU200TmpSalida3.Visible = False Then
+            If frmMain.txtMTU200TmpSalida1.Visible = False And frmMain.txtMTU200TmpSalida2.Visible = False And frmMain.txtMTU200TmpSalida3.Visible = False Then
                 StrNumBit = StrNumBit + "00"
                 StrDatos(100) = 0
                 StrDatos(101) = 0
