@@ -241,6 +241,13 @@ Public Class Dispositivo
         Return ""
     End Function
 
+    ' Sends a beacon's status unasked (code 01) to the connected client, as a beacon reporting a change.
+    Public Sub Avisar(b As Baliza)
+        Dim resp As String = EstadoBaliza(b, "01", b.Nombre, b.Numero.ToString())
+        Dim datos As Byte() = Encoding.ASCII.GetBytes("$" & resp & "*" & Suma(resp) & vbCrLf)
+        cliente.GetStream().Write(datos, 0, datos.Length)
+    End Sub
+
     ' Status report (code 01 or 12) in the beacon's own prefix and field layout.
     Private Function EstadoBaliza(b As Baliza, cod As String, nom As String, num As String) As String
         Dim t As DateTime = Reloj()
