@@ -151,6 +151,8 @@ Public NotInheritable Class Programa
     ''' <summary>Ends the program's message loop once every test of the collection has run.</summary>
     Public Shared Sub Terminar()
         If hilo Is Nothing Then Return
+        ' The program's socket reader is a foreground thread: closing the link lets the run end.
+        Formulario.Invoke(New Action(AddressOf Formulario.DesconectarTcp))
         Formulario.Invoke(New Action(AddressOf Application.ExitThread))
         hilo.Join(10000)
     End Sub
