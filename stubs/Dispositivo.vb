@@ -210,6 +210,8 @@ Public Class Dispositivo
             Case 2
                 Return pre & "02," & nom & "," & numero & "," & Num(f, 4) & "," & Num(f, 5) & "," & Leer(b.Mem, Num(f, 4), Num(f, 5))
             Case 3
+                ' An MMB02 refuses a write that carries fewer values than its count.
+                If b.Tipo = "MMB02" AndAlso f.Length - 6 < Num(f, 5) Then Return pre & "03," & nom & "," & numero & "," & Num(f, 4) & "," & Num(f, 5) & ",0"
                 b.SumaFirmware += Guardar(b.Mem, Num(f, 4), Num(f, 5), f, 6, b.Identidad())
                 Return pre & "03," & nom & "," & numero & "," & Num(f, 4) & "," & Num(f, 5) & ",1"
             Case 5
