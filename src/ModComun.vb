@@ -116,7 +116,8 @@ Partial Module ModComun
                 If TypeOf Control Is GroupBox Then
                     Borrar_SubControl(Control)
                 End If
-                If TypeOf Control Is Panel Then
+                ' The AIS message pages keep the rows their grids were built with at start.
+                If TypeOf Control Is Panel AndAlso Not Control.Name.StartsWith("TabInfoMensaje") Then
                     Borrar_SubControl(Control)
                 End If
             Next
