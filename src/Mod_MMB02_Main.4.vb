@@ -86,14 +86,8 @@ Partial Module Mod_MMB02_Main
             Else
                 If frmMain.txtmmbIDFaro.Text.Length = 0 And frmMain.nudmmbNumDispositivoRed.Value = 0 Then MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Information) : Exit Sub
                 strNumSerieFaro = frmMain.txtmmbIDFaro.Text
-                ' The Decimal value is stored as text so it can go into the request string. It is
-                ' converted back on assignment below.
+                ' The Decimal value is stored as text so it can go into the request string.
                 strNumDispositivoRed = frmMain.nudmmbNumDispositivoRed.Value
-                ' Clearing the tab also wipes the unit ID and device number. They are saved
-                ' beforehand and restored afterwards so the requests still address the same unit.
-                Borrar_Formulario(frmMain.tabMMB02)
-                frmMain.txtmmbIDFaro.Text = strNumSerieFaro
-                frmMain.nudmmbNumDispositivoRed.Value = strNumDispositivoRed
             End If
 
             Dim arrProgramacion(4) As String
