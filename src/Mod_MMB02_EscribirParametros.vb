@@ -716,7 +716,7 @@ Module Mod_MMB02_EscribirParametros
             '________________________________
             'Octavo Comando de Escritura CM243
             '________________________________
-            strVectorTxMMB02(7) = "$MTUPC,03," & strIDFARO & "," & strIDEQUIPO & ",243,40,"
+            strVectorTxMMB02(7) = "$MTUPC,03," & strIDFARO & "," & strIDEQUIPO & ",243,38,"
             'Tension Bateria baja
             byteDato = ConvertirDecimalEntero(frm.txtmmbTensionBateriaBaja.Text, 2, 2)
             strHighByte = byteDato \ 256
@@ -1947,7 +1947,7 @@ Module Mod_MMB02_EscribirParametros
 
                 strVectorTxMMB02(17) = strVectorTxMMB02(17) & byteMSB1 & "," & byteLSB0 & "," & byteLSB1 & ","
                 'Anal2 Factor B
-                longPUK = ConvertirDecimalEntero(frm.txtmmbAnal2FactorB.Text, 3, 3)
+                longPUK = ConvertirDecimalEntero(frm.txtmmbAnal2FactorB.Text, 3, 2)
                 If frm.cmbmmbSignoAnal2FactorB.SelectedItem = "-" Then
                     longPUK = longPUK + 8388608
                 End If
