@@ -162,8 +162,8 @@ Partial Module Mod_MMB02_Main
                                 .nudmmbLongitudSuperframe.Visible = False
                                 .lblmmbLongitudSuperframe.Visible = False
                             Else
-                                .nudmmbLongitudSuperframe.Visible = False
-                                .lblmmbLongitudSuperframe.Visible = False
+                                .nudmmbLongitudSuperframe.Visible = True
+                                .lblmmbLongitudSuperframe.Visible = True
                             End If
 
                             ' Position 0 also drives lblmmbResetRadioHoras, so all three controls
@@ -1190,26 +1190,30 @@ Partial Module Mod_MMB02_Main
 
                             If CharAt(bits, 4) = "0" Then
                                 .txtmmbTmpSal8.Visible = False
-                                .lblmmbConfSalida8.Visible = False
+                                .lblmmbTmpSal8.Visible = False
+                                .lblmmbTmpSal8Seg.Visible = False
                             Else
                                 .txtmmbTmpSal8.Visible = True
-                                .lblmmbConfSalida8.Visible = True
+                                .lblmmbTmpSal8.Visible = True
+                                .lblmmbTmpSal8Seg.Visible = True
                             End If
 
                             If CharAt(bits, 2) = "0" Then
                                 .cmbmmbConfSalida9.Visible = False
-                                .lblmmbConfSalida9.Visible = False
+                                .Label365.Visible = False
                             Else
                                 .cmbmmbConfSalida9.Visible = True
-                                .lblmmbConfSalida9.Visible = True
+                                .Label365.Visible = True
                             End If
 
                             If CharAt(bits, 1) = "0" Then
                                 .txtmmbTmpSal9.Visible = False
-                                .lblmmbConfSalida9.Visible = False
+                                .lblmmbTmpSal9.Visible = False
+                                .lblmmbTmpSal9Seg.Visible = False
                             Else
                                 .txtmmbTmpSal9.Visible = True
-                                .lblmmbConfSalida9.Visible = True
+                                .lblmmbTmpSal9.Visible = True
+                                .lblmmbTmpSal9Seg.Visible = True
                             End If
                         End If
 
