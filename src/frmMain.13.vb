@@ -73,10 +73,13 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Has no Handles clause and dispatches on the sender's Name. A sender whose name is not listed
-    ''' leaves every label unchanged. Tension selects resource string 73 and Corriente selects 380.
+    ''' Dispatches on the sender's Name. Tension selects resource string 73 and Corriente selects
+    ''' 380.
     ''' </summary>
-    Private Sub CambiarTextoSegunTensionOcorriente(sender As Object, e As EventArgs)
+    Private Sub CambiarTextoSegunTensionOcorriente(sender As Object, e As EventArgs) Handles _
+    rbnmmbEntradaAnal1_Tension.CheckedChanged, rbnmmbEntradaAnal1_Corriente.CheckedChanged, rbnmmbEntradaAnal2_Tension.CheckedChanged, rbnmmbEntradaAnal2_Corriente.CheckedChanged, _
+    rbnmmbEntradaAnal3_Tension.CheckedChanged, rbnmmbEntradaAnal3_Corriente.CheckedChanged, rbnmmbEntradaAnal4_Tension.CheckedChanged, rbnmmbEntradaAnal4_Corriente.CheckedChanged, _
+    rbnmmbEntradaAnal5_Tension.CheckedChanged, rbnmmbEntradaAnal5_Corriente.CheckedChanged, rbnmmbEntradaAnal6_Tension.CheckedChanged, rbnmmbEntradaAnal6_Corriente.CheckedChanged
 
         Select Case sender.name
             Case "rbnmmbEntradaAnal1_Tension"
