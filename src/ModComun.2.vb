@@ -174,7 +174,7 @@ Partial Module ModComun
                         ' Selects only if an item equal to the saved text exists.
                         If TypeOf CtrlIn Is ComboBox Then CtrlIn.selecteditem = mChecked
                         If TypeOf CtrlIn Is RadioButton Then CtrlIn.checked = mChecked
-                        If TypeOf CtrlIn Is NumericUpDown Then CtrlIn.Text = mChecked
+                        If TypeOf CtrlIn Is NumericUpDown Then CtrlIn.Value = CDec(mChecked)
                         If TypeOf CtrlIn Is Label Then CtrlIn.Text = mChecked
                     End If
                 End If
