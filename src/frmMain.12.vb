@@ -484,7 +484,8 @@ Partial Public Class frmMain
             ' This changes the text box itself, so each click adds one more line break. Empty
             ' lines are skipped below, so the extra breaks send nothing.
             txtTramasdePruebas.Text = txtTramasdePruebas.Text & vbNewLine ' Here I add a NewLine to have a complete last line
-            Dim aim() As String = Split(txtTramasdePruebas.Text, vbNewLine)
+            ' A line typed with Enter ends in LF alone under Mono, in CR LF under Windows.
+            Dim aim() As String = Split(txtTramasdePruebas.Text.Replace(vbCr, ""), vbLf)
 
             ' Each non-empty line is sent as its own frame, in the order it appears.
             For i As Integer = 0 To aim.Length - 1
