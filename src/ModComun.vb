@@ -53,8 +53,8 @@ Partial Module ModComun
                     Control.checked = False
                 End If
                 If TypeOf Control Is NumericUpDown Then
-                    ' This is a late-bound assignment, and the control ends up showing "0".
-                    Control.text = 0
+                    ' Its value, not just its text: under Mono the text alone may leave the value as it was.
+                    Control.Value = 0
                 End If
                 If TypeOf Control Is DataGridView Then
                     Control.rows.clear()
@@ -105,7 +105,7 @@ Partial Module ModComun
                     Control.Image = frmMain.pboxIconoGris.Image
                 End If
                 If TypeOf Control Is NumericUpDown Then
-                    Control.text = 0
+                    Control.Value = 0
                 End If
                 If TypeOf Control Is DataGridView Then
                     Control.rows.clear()
