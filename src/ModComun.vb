@@ -53,7 +53,7 @@ Partial Module ModComun
                     Control.checked = False
                 End If
                 If TypeOf Control Is NumericUpDown Then
-                    ' Its value, not just its text: under Mono the text alone may leave the value as it was.
+                    ' The value itself: under Mono the text alone may leave the value as it was.
                     Control.Value = 0
                 End If
                 If TypeOf Control Is DataGridView Then
