@@ -17,18 +17,9 @@ Public Class CoordinadorTests
         Loop
     End Sub
 
-    Private Shared Iterator Function Todos(c As Control) As IEnumerable(Of Control)
-        For Each h As Control In c.Controls
-            Yield h
-            For Each n In Todos(h)
-                Yield n
-            Next
-        Next
-    End Function
-
     ' True when one of the message boxes shown since the last Responder holds text n of the language file.
     Private Shared Function Dijo(n As Integer) As Boolean
-        Return Programa.Mensajes.Any(Function(m) m.Contains(Global.Transceiver.ModComun.mvarCadenasRecursos(n)))
+        Return Programa.Mensajes.Any(Function(m) m.Contains(Programa.Texto(n)))
     End Function
 
     ' Shows or hides the advanced pages by sending name 666, number 666 on the Telemandos tab.
@@ -58,7 +49,7 @@ Public Class CoordinadorTests
     ' Every coordinator field a user can set, by name: text, chosen index or ticked state.
     Private Shared Function Campos() As Dictionary(Of String, String)
         Dim d As New Dictionary(Of String, String)
-        For Each c In Todos(F.tabCoordinador)
+        For Each c In Programa.Todos(F.tabCoordinador)
             If c.Name.StartsWith("txttrnsInfo") OrElse c.Name = "txttrnsNumSerie" Then Continue For
             If TypeOf c Is TextBoxBase Then d(c.Name) = c.Text
             If TypeOf c Is ComboBox Then d(c.Name) = CType(c, ComboBox).SelectedIndex.ToString()
@@ -92,7 +83,7 @@ Public Class CoordinadorTests
             {"txttrnsTimeoutRespuestaBalizaICM", "02.50"}, {"txttrnsIDRedRadiocraft", "33"},
             {"txttrnsTelfCContro1", "600111222"}, {"txttrnsTelfCContro2", "34911222333"}}
         Dim k As Integer = 0
-        For Each c In Todos(F.tabCoordinador)
+        For Each c In Programa.Todos(F.tabCoordinador)
             If TypeOf c Is TextBoxBase AndAlso textos.ContainsKey(c.Name) Then c.Text = textos(c.Name)
             If TypeOf c Is ComboBox Then CType(c, ComboBox).SelectedIndex = Math.Min(1 + k Mod 2, CType(c, ComboBox).Items.Count - 1)
             If TypeOf c Is CheckBox Then CType(c, CheckBox).Checked = k Mod 3 <> 0
@@ -133,7 +124,7 @@ Public Class CoordinadorTests
                         F.btnEscribirMemoriaTransceiver.PerformClick()
                         Assert.True(Dijo(1085), String.Join(" | ", Programa.Mensajes))
                         Assert.Equal(4321, Programa.Equipo.Coord(14) * 256 + Programa.Equipo.Coord(15))
-                        For Each c In Todos(F.tabCoordinador).OfType(Of TextBoxBase)()
+                        For Each c In Programa.Todos(F.tabCoordinador).OfType(Of TextBoxBase)()
                             c.Text = ""
                         Next
                         Programa.Responder()
@@ -173,7 +164,7 @@ Public Class CoordinadorTests
                             Programa.Responder(fichero)
                             F.btnSalvarFicheroTRNS.PerformClick()
                             Assert.True(Dijo(1072), String.Join(" | ", Programa.Mensajes))
-                            For Each c In Todos(F.tabCoordinador).OfType(Of TextBoxBase)()
+                            For Each c In Programa.Todos(F.tabCoordinador).OfType(Of TextBoxBase)()
                                 c.Text = ""
                             Next
                             Programa.Responder(fichero)

@@ -40,27 +40,6 @@ Public Class MTU300Tests
         End Get
     End Property
 
-    Private Shared Function Baliza1() As DeviceStub.Baliza
-        Return Programa.Equipo.Balizas.First(Function(b) b.Nombre = "BALIZA1")
-    End Function
-
-    Private Shared Function Recurso(indice As Integer) As String
-        Return Global.Transceiver.ModComun.mvarCadenasRecursos(indice)
-    End Function
-
-    Private Shared Function Control(nombre As String) As Control
-        Return F.Controls.Find(nombre, True)(0)
-    End Function
-
-    Private Shared Iterator Function Todos(c As Control) As IEnumerable(Of Control)
-        For Each h As Control In c.Controls
-            Yield h
-            For Each n In Todos(h)
-                Yield n
-            Next
-        Next
-    End Function
-
     Private Shared Function Temporal(extension As String) As String
         Return Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "er_" & Guid.NewGuid().ToString("N") & extension)
     End Function
@@ -81,7 +60,7 @@ Public Class MTU300Tests
     ' Types and picks Valores into Config ER (on the program's thread).
     Private Shared Sub Rellenar()
         For Each v In Valores
-            Dim c = Control(v.Key)
+            Dim c = Programa.Control(v.Key)
             If TypeOf c Is ComboBox Then
                 CType(c, ComboBox).SelectedIndex = CInt(v.Value)
             ElseIf TypeOf c Is CheckBox Then
@@ -97,7 +76,7 @@ Public Class MTU300Tests
     ' What each input of Config ER holds, by name: its text, "#" and its list index, or its tick.
     Private Shared Function Estado() As Dictionary(Of String, String)
         Dim r As New Dictionary(Of String, String)
-        For Each c In Todos(F.tabER)
+        For Each c In Programa.Todos(F.tabER)
             If TypeOf c Is TextBoxBase Then r(c.Name) = c.Text
             If TypeOf c Is ComboBox Then r(c.Name) = "#" & CType(c, ComboBox).SelectedIndex
             If TypeOf c Is CheckBox Then r(c.Name) = CType(c, CheckBox).Checked.ToString()
@@ -116,7 +95,7 @@ Public Class MTU300Tests
     Private Shared Function Ocultos() As List(Of String)
         Return Programa.Ui(Function() Valores.Keys.Where(
             Function(n)
-                Dim c = Control(n)
+                Dim c = Programa.Control(n)
                 Dim p = c.Parent
                 While p IsNot F.tabER
                     If TypeOf p Is TabPage Then CType(p.Parent, TabControl).SelectedTab = CType(p, TabPage)
@@ -143,7 +122,7 @@ Public Class MTU300Tests
                         F.btnEscribirFicheroIridium.PerformClick()
                     End Sub)
         Assert.True(File.Exists(ruta), String.Join(" | ", Programa.Mensajes))
-        Assert.Contains(Recurso(1072), Programa.Mensajes.Single())
+        Assert.Contains(Programa.Texto(1072), Programa.Mensajes.Single())
         sbd = ruta
         Return ruta
     End Function
@@ -176,7 +155,7 @@ Public Class MTU300Tests
 
     <Fact>
     Public Sub C1_Lee_los_parametros_de_la_baliza()
-        Dim b = Baliza1()
+        Dim b = Programa.Baliza("BALIZA1")
         b.Mem(59) = 17
         ' The report hides the network ID (byte 0).
         b.Masc(0) = 254
@@ -200,7 +179,7 @@ Public Class MTU300Tests
 
     <Fact>
     Public Sub C2_Escribe_los_parametros_en_la_baliza()
-        Dim b = Baliza1()
+        Dim b = Programa.Baliza("BALIZA1")
         ConfigER(False)
         Programa.Responder()
         Programa.Ui(Sub()
@@ -239,7 +218,7 @@ Public Class MTU300Tests
 
     <Fact>
     Public Sub C3_Inicializar_muestra_todos_los_parametros()
-        Dim b = Baliza1()
+        Dim b = Programa.Baliza("BALIZA1")
         Dim mascaras = b.Masc.ToArray()
         For k = 0 To 14
             b.Masc(k) = 0
@@ -268,7 +247,7 @@ Public Class MTU300Tests
                         guardado = Estado()
                         F.btnSaveFileMT300.PerformClick()
                     End Sub)
-        Assert.Contains(Recurso(1072), Programa.Mensajes.Single())
+        Assert.Contains(Programa.Texto(1072), Programa.Mensajes.Single())
         Programa.Responder(ruta)
         Programa.Ui(Sub()
                         F.btnMostrarParametros.PerformClick()
@@ -316,14 +295,14 @@ Public Class MTU300Tests
             File.WriteAllBytes(ruta, malo)
             Programa.Responder(ruta)
             Programa.Ui(Sub() F.btnLeerFicheroIridium.PerformClick())
-            Assert.Contains(Recurso(caso.Item2), Programa.Mensajes.Single())
+            Assert.Contains(Programa.Texto(caso.Item2), Programa.Mensajes.Single())
             Iguales(antes, Programa.Ui(Function() Estado()))
         Next
     End Sub
 
     <Fact>
     Public Sub ComprobarFormularioMTU300_se_detiene_en_el_primer_campo_fuera_de_rango()
-        Dim b = Baliza1()
+        Dim b = Programa.Baliza("BALIZA1")
         ConfigER(False)
         Dim memoria = b.Mem.Take(113).ToArray()
         Programa.Responder()
@@ -336,14 +315,14 @@ Public Class MTU300Tests
         ' The confirmation, then the range message of the first field only (the second one's
         ' message would end in "(255)"); nothing is sent.
         Assert.Equal(2, Programa.Mensajes.Count)
-        Assert.Contains(Recurso(1014), Programa.Mensajes(1))
+        Assert.Contains(Programa.Texto(1014), Programa.Mensajes(1))
         Assert.DoesNotContain("(255)", Programa.Mensajes(1))
         Assert.Equal(memoria, b.Mem.Take(113))
     End Sub
 
     <Fact>
     Public Sub C6_Estado_de_la_baliza_y_su_actualizacion_automatica()
-        Dim b = Baliza1()
+        Dim b = Programa.Baliza("BALIZA1")
         Dim tension = b.Tension
         EstadoER(True, False)
         Try
@@ -351,7 +330,7 @@ Public Class MTU300Tests
             Programa.Ui(Sub() F.btnVerEstadoBaliza_MTU300.PerformClick())
             Assert.Empty(Programa.Mensajes)
             Programa.Ui(Sub()
-                            Assert.Equal(Recurso(1054), F.txtEstadoResultado.Text)
+                            Assert.Equal(Programa.Texto(1054), F.txtEstadoResultado.Text)
                             Assert.Equal("43º28.200N", F.txtEstadoLatitud.Text)
                             Assert.Equal("003º48.600W", F.txtEstadoLongitud.Text)
                             Assert.Equal("8", F.txtEstadoNumSatelites.Text)
@@ -375,7 +354,7 @@ Public Class MTU300Tests
 
     <Fact>
     Public Sub Un_estado_con_alarmas_y_salidas_pone_sus_iconos_y_su_fila()
-        Dim b = Baliza1()
+        Dim b = Programa.Baliza("BALIZA1")
         Dim alarmas = b.Alarmas
         Dim estado = b.Estado
         b.Alarmas = "1100000000101"
@@ -387,16 +366,16 @@ Public Class MTU300Tests
                             Dim r = Fila("1")
                             For i = 0 To 12
                                 Dim icono = If(b.Alarmas(i) = "1"c, F.pboxIconoRojo.Image, F.pboxIconoVerde.Image)
-                                Assert.Same(icono, CType(Control("pboxEstado" & (i + 1)), PictureBox).Image)
+                                Assert.Same(icono, CType(Programa.Control("pboxEstado" & (i + 1)), PictureBox).Image)
                                 Assert.Same(icono, r.Cells("Column" & (i + 1)).Value)
                             Next
                             For i = 1 To 3
                                 Dim icono = If(b.Estado(i) = "1"c, F.pboxIconoVerde.Image, F.pboxIconoGris.Image)
-                                Assert.Same(icono, CType(Control("pboxEstadoSalida" & i), PictureBox).Image)
+                                Assert.Same(icono, CType(Programa.Control("pboxEstadoSalida" & i), PictureBox).Image)
                                 Assert.Same(icono, r.Cells("Column" & (13 + i)).Value)
                             Next
-                            Assert.Equal(Recurso(1057), F.txtEstadoBaliza.Text)
-                            Assert.Equal(Recurso(1057), r.Cells("colEstado").Value)
+                            Assert.Equal(Programa.Texto(1057), F.txtEstadoBaliza.Text)
+                            Assert.Equal(Programa.Texto(1057), r.Cells("colEstado").Value)
                             Assert.Equal("BALIZA1", r.Cells("colNombre").Value)
                         End Sub)
         Finally
@@ -407,14 +386,14 @@ Public Class MTU300Tests
 
     <Fact>
     Public Sub C7_Estado_guardado_en_el_coordinador()
-        Dim b = Baliza1()
+        Dim b = Programa.Baliza("BALIZA1")
         Dim rpm = b.Rpm
         b.Rpm = 33
         EstadoER(False, False)
         Try
             Programa.Responder()
             Programa.Ui(Sub() F.btnMTU300EstadoTransceiver.PerformClick())
-            Assert.Contains(Recurso(1008), Programa.Mensajes.Single())
+            Assert.Contains(Programa.Texto(1008), Programa.Mensajes.Single())
             Programa.Ui(Sub()
                             Assert.Equal("BALIZA1", F.txtEstadoNombre.Text)
                             Assert.Equal("33 RPM", F.txtEstadoRevoluciones.Text)
@@ -427,7 +406,7 @@ Public Class MTU300Tests
 
     <Fact>
     Public Sub C8_Telemando_MTU300_con_cada_opcion()
-        Dim b = Baliza1()
+        Dim b = Programa.Baliza("BALIZA1")
         Dim opciones = {"jrbTelemandoReset", "jrbTelemandoAutodeteccion", "jrbTelemandoSinNotificacion",
                         "jrbTelemandoSD1ON", "jrbTelemandoSD2ON", "jrbTelemandoSD3ON", "jrbTelemandoSD2OFF",
                         "jrbTelemandoSD1OFF", "jrbTelemandoSD3OFF", "jrbTelemandoDestelladorON",
@@ -443,10 +422,10 @@ Public Class MTU300Tests
                             F.txtTelemandoNombre.Text = "BALIZA1"
                             F.txtTelemandoNumero.Text = "1"
                             F.chkConexionDirectaTelemando.Checked = directo
-                            CType(Control(opcion), RadioButton).Checked = True
+                            CType(Programa.Control(opcion), RadioButton).Checked = True
                             F.btnTelemandoEnviar_MTU300.PerformClick()
                         End Sub)
-            Assert.Contains(Recurso(1049), Programa.Mensajes.Single())
+            Assert.Contains(Programa.Texto(1049), Programa.Mensajes.Single())
             If opcion.StartsWith("jrbTelemandoSD") Then
                 Assert.Equal(If(opcion.EndsWith("ON"), "1"c, "0"c), b.Estado(CInt(opcion.Substring(14, 1))))
             End If
@@ -455,7 +434,7 @@ Public Class MTU300Tests
 
     <Fact>
     Public Sub C9_Memoria_y_calibracion_del_modulo_radio()
-        Dim b = Baliza1()
+        Dim b = Programa.Baliza("BALIZA1")
         For k = 0 To 227
             b.Mem(7936 + k) = CByte((k * 7 + 3) Mod 256)
         Next
@@ -489,10 +468,10 @@ Public Class MTU300Tests
                             F.btnEscribirMemoriaRadio.PerformClick()
                         End Sub)
             Assert.Equal(200, b.Mem(7936 + 7 * 16 + 4))
-            Assert.Contains(Recurso(1027), Programa.Mensajes.Last())
+            Assert.Contains(Programa.Texto(1027), Programa.Mensajes.Last())
             Programa.Responder()
             Programa.Ui(Sub() F.btnConfirmarConfiguracionRadio.PerformClick())
-            Assert.Contains(Recurso(1049), Programa.Mensajes.Single())
+            Assert.Contains(Programa.Texto(1049), Programa.Mensajes.Single())
             ' Calibration on the direct cable: the same steps.
             Programa.Responder()
             Programa.Ui(Sub()
@@ -508,7 +487,7 @@ Public Class MTU300Tests
             Assert.Equal(77, b.Mem(8064 + 97))
             Programa.Responder()
             Programa.Ui(Sub() F.btnConfirmarCalibracionRadio.PerformClick())
-            Assert.Contains(Recurso(1049), Programa.Mensajes.Single())
+            Assert.Contains(Programa.Texto(1049), Programa.Mensajes.Single())
         Finally
             If avanzado Then Programa.Ui(alternar)
         End Try

@@ -2,18 +2,10 @@
 <Collection("Programa")>
 Public Class OtrosEquiposTests
 
-    Private Shared Function Texto(indice As Integer) As String
-        Return Global.Transceiver.ModComun.mvarCadenasRecursos(indice)
-    End Function
-
-    Private Shared Function Baliza(nombre As String) As DeviceStub.Baliza
-        Return Programa.Equipo.Balizas.First(Function(b) b.Nombre = nombre)
-    End Function
-
     ' Asks for BOYA3's status with the given button, its battery set to the given voltage.
     Private Shared Sub PedirEstadoMMB01(nombre As String, numero As String, tension As Double, coordinador As Boolean)
         Programa.Conectar()
-        Dim boya = Baliza("BOYA3")
+        Dim boya = Programa.Baliza("BOYA3")
         Dim antes = boya.Tension
         boya.Tension = tension
         Try
@@ -83,7 +75,7 @@ Public Class OtrosEquiposTests
                         PrepararMTU400()
                         f.btnMtu400LeerDispositivo.PerformClick()
                     End Sub)
-        Assert.Contains(Texto(1074), Assert.Single(Programa.Mensajes))
+        Assert.Contains(Programa.Texto(1074), Assert.Single(Programa.Mensajes))
         ' The three reply blocks, as the program stores them, decoded into the form.
         Programa.Ui(Sub()
                         Dim f = Programa.Formulario
@@ -120,7 +112,7 @@ Public Class OtrosEquiposTests
                         PrepararMTU400()
                         Programa.Formulario.btnMtu400EscribirDispositivo.PerformClick()
                     End Sub)
-        Assert.Contains(Programa.Mensajes, Function(m) m.Contains(Texto(1074)))
+        Assert.Contains(Programa.Mensajes, Function(m) m.Contains(Programa.Texto(1074)))
         ' An output left without a choice stops the write with message 1075.
         Programa.Responder()
         Programa.Ui(Sub()
@@ -128,7 +120,7 @@ Public Class OtrosEquiposTests
                         Programa.Formulario.cmbmtu400ConfSalida2.SelectedIndex = -1
                         Assert.False(Global.Transceiver.Mod_MTU400.ComprobarFormularioMTU400())
                     End Sub)
-        Assert.Single(Programa.Mensajes, Function(m) m.Contains(Texto(1075)))
+        Assert.Single(Programa.Mensajes, Function(m) m.Contains(Programa.Texto(1075)))
     End Sub
 
     <Fact>
@@ -146,7 +138,7 @@ Public Class OtrosEquiposTests
                             f.rbmtu400NormCdoEx2.Checked = True
                             f.btnMtu400GuardarFichero.PerformClick()
                         End Sub)
-            Assert.Contains(Texto(1072), Assert.Single(Programa.Mensajes))
+            Assert.Contains(Programa.Texto(1072), Assert.Single(Programa.Mensajes))
             Programa.Responder(fichero)
             Programa.Ui(Sub()
                             Dim f = Programa.Formulario
@@ -179,7 +171,7 @@ Public Class OtrosEquiposTests
         Dim fichero = Path.Combine(Path.GetTempPath(), "firmware" & Guid.NewGuid().ToString("N") & ".mot")
         File.WriteAllLines(fichero, {Registro("S0", "0000", Text.Encoding.ASCII.GetBytes("HDR")), Registro("S2", "0F0000", datos.Take(50).ToArray()),
                                      Registro("S2", "0F0032", datos.Skip(50).ToArray()), Registro("S8", "0F0000", {})})
-        Dim baliza1 = Baliza("BALIZA1")
+        Dim baliza1 = Programa.Baliza("BALIZA1")
         baliza1.SumaFirmware = 0
         Array.Clear(baliza1.Mem, 1024, 64)
         Try

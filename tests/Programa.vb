@@ -157,7 +157,23 @@ Public NotInheritable Class Programa
         hilo.Join(10000)
     End Sub
 
-    Private Shared Iterator Function Todos(c As Control) As IEnumerable(Of Control)
+    ''' <summary>A text of the loaded language file.</summary>
+    Public Shared Function Texto(indice As Integer) As String
+        Return Global.Transceiver.ModComun.mvarCadenasRecursos(indice)
+    End Function
+
+    ''' <summary>A beacon of the stand-in, by name.</summary>
+    Public Shared Function Baliza(nombre As String) As DeviceStub.Baliza
+        Return Equipo.Balizas.First(Function(b) b.Nombre = nombre)
+    End Function
+
+    ''' <summary>A control of the form, by name.</summary>
+    Public Shared Function Control(nombre As String) As Control
+        Return Formulario.Controls.Find(nombre, True)(0)
+    End Function
+
+    ''' <summary>Every control inside c, at any depth.</summary>
+    Public Shared Iterator Function Todos(c As Control) As IEnumerable(Of Control)
         For Each h As Control In c.Controls
             Yield h
             For Each n In Todos(h)

@@ -200,7 +200,7 @@ Public Class ProgramaTests
         Dim tension As String = Nothing
         Programa.Ui(Sub()
                         f.TabControlPrincipal.SelectedTab = f.tabMMB02
-                        For Each c In Todos(f.tabMMB02).Where(Function(x) (TypeOf x Is TextBox OrElse TypeOf x Is MaskedTextBox) AndAlso x.Visible AndAlso x.Text.Trim(" "c, "."c, ","c) = "")
+                        For Each c In Programa.Todos(f.tabMMB02).Where(Function(x) (TypeOf x Is TextBox OrElse TypeOf x Is MaskedTextBox) AndAlso x.Visible AndAlso x.Text.Trim(" "c, "."c, ","c) = "")
                             c.Text = "1"
                         Next
                         f.txtmmbIDFaro.Text = "FARO9"
@@ -210,7 +210,7 @@ Public Class ProgramaTests
                         f.rbnmmbEntradaAnal1_Corriente.Checked = True
                         f.cmbmmbPotenciaRadio.SelectedIndex = 2
                         f.nudmmbMaximaTemperatura.Value = 45
-                        etiqueta = Todos(f.tabMMB02).OfType(Of Label)().First(Function(l) l.Visible AndAlso l.Text <> "")
+                        etiqueta = Programa.Todos(f.tabMMB02).OfType(Of Label)().First(Function(l) l.Visible AndAlso l.Text <> "")
                         f.TabFirmware.Parent = f.TabControlPrincipal
                         f.txtRutaFicheroFirmware.Text = "firmware.mot"
                     End Sub)
@@ -454,15 +454,6 @@ Public Class ProgramaTests
             p.WaitForExit()
             Return (p.ExitCode, salida.Result)
         End Using
-    End Function
-
-    Private Shared Iterator Function Todos(c As Control) As IEnumerable(Of Control)
-        For Each h As Control In c.Controls
-            Yield h
-            For Each n In Todos(h)
-                Yield n
-            Next
-        Next
     End Function
 
 End Class
