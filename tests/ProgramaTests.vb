@@ -400,6 +400,21 @@ Public Class ProgramaTests
         End Select
     End Sub
 
+    ' The title bar's minimise button, then the maximise button, which brings a minimised window
+    ' back to normal. (Maximising itself is left to the window manager, which under Mono refuses it
+    ' for a form without a maximise box.)
+    <Fact>
+    Public Sub A9_Minimizar_y_restaurar()
+        Dim f = Programa.Formulario
+        Dim estado = Function(boton As Button) As FormWindowState
+                         Programa.Ui(Sub() boton.PerformClick())
+                         Thread.Sleep(1500)
+                         Return Programa.Ui(Function() f.WindowState)
+                     End Function
+        Assert.Equal(FormWindowState.Minimized, estado(f.btnMinimizar2))
+        Assert.Equal(FormWindowState.Normal, estado(f.btnMaximizar2))
+    End Sub
+
     ' Closing the progress panel while an ER remote command waits for an answer that never comes
     ' (the MMB01 beacon BOYA3 does not answer code 05) ends the wait at once, with no timeout
     ' message.
