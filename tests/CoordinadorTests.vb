@@ -178,29 +178,30 @@ Public Class CoordinadorTests
         End Try
     End Sub
 
-    <Fact>
-    Public Sub B4_Lee_escribe_y_confirma_la_memoria_radio_del_coordinador()
-        Programa.Conectar()
+    ' Reads a radio block of the coordinator into its grid (cell column 1 + offset Mod 16, row
+    ' offset \ 16), writes one edited cell back and confirms it, on the 666 advanced pages.
+    Private Shared Sub LeerEscribirYConfirmar(g As DataGridView, inicio As Integer, cantidad As Integer, paso As Integer,
+                                              leer As Button, escribir As Button, confirmar As Button,
+                                              fila As Integer, columna As Integer, valor As Byte)
         Dim coord = Programa.Equipo.Coord
-        For k = 0 To 127
-            coord(7936 + k) = CByte((k * 7 + 3) Mod 256)
+        For k = 0 To cantidad - 1
+            coord(inicio + k) = CByte((k * paso + 3) Mod 256)
         Next
         Programa.Ui(Sub()
                         Avanzado(True)
                         Try
-                            Dim g = F.dgvMemoriaRadioCoordinador
                             Mostrar(g)
                             Programa.Responder()
-                            F.btnLeerMemoriaRadioCoordinador.PerformClick()
+                            leer.PerformClick()
                             Assert.Empty(Programa.Mensajes)
-                            Assert.Equal(Enumerable.Range(0, 128).Select(Function(k) CStr(coord(7936 + k))),
-                                         Enumerable.Range(0, 128).Select(Function(k) CStr(g.Item(1 + k Mod 16, k \ 16).Value)))
-                            g.Item(5, 3).Value = "200"
-                            F.btnEscribirMemoriaRadioCoordinador.PerformClick()
-                            Assert.Equal(200, coord(7936 + 3 * 16 + 4))
+                            Assert.Equal(Enumerable.Range(0, cantidad).Select(Function(k) CStr(coord(inicio + k))),
+                                         Enumerable.Range(0, cantidad).Select(Function(k) CStr(g.Item(1 + k Mod 16, k \ 16).Value)))
+                            g.Item(columna, fila).Value = CStr(valor)
+                            escribir.PerformClick()
+                            Assert.Equal(valor, coord(inicio + fila * 16 + columna - 1))
                             Assert.True(Dijo(1027))
                             Programa.Responder()
-                            F.btnConfirmarConfiguracionRadioCoordinador.PerformClick()
+                            confirmar.PerformClick()
                             Assert.True(Dijo(1049), String.Join(" | ", Programa.Mensajes))
                         Finally
                             Avanzado(False)
@@ -209,33 +210,17 @@ Public Class CoordinadorTests
     End Sub
 
     <Fact>
+    Public Sub B4_Lee_escribe_y_confirma_la_memoria_radio_del_coordinador()
+        Programa.Conectar()
+        LeerEscribirYConfirmar(F.dgvMemoriaRadioCoordinador, 7936, 128, 7, F.btnLeerMemoriaRadioCoordinador,
+                               F.btnEscribirMemoriaRadioCoordinador, F.btnConfirmarConfiguracionRadioCoordinador, 3, 5, 200)
+    End Sub
+
+    <Fact>
     Public Sub B5_Lee_escribe_y_confirma_la_calibracion_radio_del_coordinador()
         Programa.Conectar()
-        Dim coord = Programa.Equipo.Coord
-        For k = 0 To 99
-            coord(8064 + k) = CByte((k * 5 + 1) Mod 256)
-        Next
-        Programa.Ui(Sub()
-                        Avanzado(True)
-                        Try
-                            Dim g = F.dgvCalibracionRadioCoordinador
-                            Mostrar(g)
-                            Programa.Responder()
-                            F.btnLeerCalibracionRadioCoordinador.PerformClick()
-                            Assert.Empty(Programa.Mensajes)
-                            Assert.Equal(Enumerable.Range(0, 100).Select(Function(k) CStr(coord(8064 + k))),
-                                         Enumerable.Range(0, 100).Select(Function(k) CStr(g.Item(1 + k Mod 16, k \ 16).Value)))
-                            g.Item(2, 6).Value = "77"
-                            F.btnEscribirCalibracionRadioCalibracion.PerformClick()
-                            Assert.Equal(77, coord(8064 + 6 * 16 + 1))
-                            Assert.True(Dijo(1027))
-                            Programa.Responder()
-                            F.btnConfirmarCalibracionRadioCoordinador.PerformClick()
-                            Assert.True(Dijo(1049), String.Join(" | ", Programa.Mensajes))
-                        Finally
-                            Avanzado(False)
-                        End Try
-                    End Sub)
+        LeerEscribirYConfirmar(F.dgvCalibracionRadioCoordinador, 8064, 100, 5, F.btnLeerCalibracionRadioCoordinador,
+                               F.btnEscribirCalibracionRadioCalibracion, F.btnConfirmarCalibracionRadioCoordinador, 6, 2, 77)
     End Sub
 
     <Fact>
