@@ -380,9 +380,15 @@ Partial Module Mod_MMB02_Main
                     End If
 
                     If Trim(TramaMensajesAIS_Div(4)) = "21" Then
+                        frmMain.dgvmmbEstadoMensaje21.Item("Colmsg21Valor", 0).Value = TramaMensajesAIS_Div(5)
+                        frmMain.dgvmmbEstadoMensaje21.Item("Colmsg21Valor", 1).Value = TramaMensajesAIS_Div(6)
+                        frmMain.dgvmmbEstadoMensaje21.Item("Colmsg21Valor", 2).Value = TramaMensajesAIS_Div(7)
+                        frmMain.dgvmmbEstadoMensaje21.Item("Colmsg21Valor", 3).Value = TramaMensajesAIS_Div(8)
+                        frmMain.dgvmmbEstadoMensaje21.Item("Colmsg21Valor", 4).Value = TramaMensajesAIS_Div(9)
+                        frmMain.dgvmmbEstadoMensaje21.Item("Colmsg21Valor", 5).Value = TramaMensajesAIS_Div(10)
                     End If
                     ' Any numeric message type is treated as answered and cleared, including types
-                    ' such as 21 that write nothing to a grid.
+                    ' that have no grid of their own.
                     tramaMMB02_RespuestaMensajeAISxEstado = ""
                     Return True
 

@@ -605,12 +605,14 @@ Module Mod_MTU300_LeerParametros
                 .Cells("colQGPS").Value = mS(12)
                 .Cells("colDist").Value = mS(13) & " m."
 
-                ' Alarmas (campo 14): rojo si "1"
+                ' Alarmas (campo 14): rojo si "1". Como en Estado ER, el carácter 10 (MF12) va a
+                ' Column13 y los caracteres 11 y 12 a Column11 y Column12.
                 For i = 0 To 12
+                    Dim col As Integer = If(i < 10, i + 1, If(i = 10, 13, i))
                     If CharAt(mS(14), i) = "1" Then
-                        .Cells("Column" & (i + 1)).Value = frmMain.pboxIconoRojo.Image
+                        .Cells("Column" & col).Value = frmMain.pboxIconoRojo.Image
                     Else
-                        .Cells("Column" & (i + 1)).Value = frmMain.pboxIconoVerde.Image
+                        .Cells("Column" & col).Value = frmMain.pboxIconoVerde.Image
                     End If
                 Next
                 ' Salidas 1 a 3 (campo 15, caracteres 1 a 3): gris si "0"

@@ -598,20 +598,21 @@ Module Mod_MTU300_Main
                     If LastTramaConfAutoprogramacion.Length = 0 Then MTU300_ComprobarRespuestaTrama = False : Exit Function
 
                     Dim mS() As String = LastTramaConfAutoprogramacion.Split(",")
-                    ' On a code other than 0 the reply stays in the buffer and False is returned.
+                    ' On a code other than 0 the error is shown once, the buffer is cleared and False is returned.
                     If CInt(mS(4)) = 0 Then
                         MsgBox("Cambio a modo autoprogramación (Actualización firmware): OK (0)", MsgBoxStyle.Information, "Operación realizada con éxito")
                         LastTramaConfAutoprogramacion = ""
                         MTU300_ComprobarRespuestaTrama = True
                     Else
                         MsgBox("Respuesta modo autoprogramación: Error de checksum(1)" & vbNewLine & "Reintentando...", MsgBoxStyle.Critical, "Error de actualización")
+                        LastTramaConfAutoprogramacion = ""
                         MTU300_ComprobarRespuestaTrama = False
                     End If
 
                 Case "12"
-                    ' The status reply may arrive in either the MTU300 or the MMB02 form. When
-                    ' both are present, the MTU300 one is handled first.
-                    If TramaMTU300_RespuestaEstadoBalizaMemoria.Length = 0 And TramaMMB02_RespuestaEstadoBalizaMemoria.Length = 0 Then MTU300_ComprobarRespuestaTrama = False : Exit Function
+                    ' The status reply may arrive in the MTU300, MMB02 or MMB01 form. When
+                    ' several are present, they are handled in that order.
+                    If TramaMTU300_RespuestaEstadoBalizaMemoria.Length = 0 And TramaMMB02_RespuestaEstadoBalizaMemoria.Length = 0 And TramaMMB01_RespuestaEstadoBaliza.Length = 0 Then MTU300_ComprobarRespuestaTrama = False : Exit Function
                     
                     If TramaMTU300_RespuestaEstadoBalizaMemoria.Length > 0 Then
                         Dim MTU300Split() As String
@@ -636,7 +637,7 @@ Module Mod_MTU300_Main
                         Else
                             MTU300_ComprobarRespuestaTrama = False
                         End If
-                    Else
+                    ElseIf TramaMMB02_RespuestaEstadoBalizaMemoria.Length > 0 Then
                         Dim MMB02Split() As String
                         MMB02Split = Split(TramaMMB02_RespuestaEstadoBalizaMemoria, ",")
                         If IsNumeric(MMB02Split(3)) Then
@@ -654,6 +655,25 @@ Module Mod_MTU300_Main
                             frmMain.lblTextoProgreso.Text = mvarCadenasRecursos(1039)
                             MMB02_ProcesarEstadoBaliza(TramaMMB02_RespuestaEstadoBalizaMemoria)
                             TramaMMB02_RespuestaEstadoBalizaMemoria = ""
+                            MTU300_ComprobarRespuestaTrama = True
+                        Else
+                            MTU300_ComprobarRespuestaTrama = False
+                        End If
+                    Else
+                        Dim MMB01Split() As String
+                        MMB01Split = Split(TramaMMB01_RespuestaEstadoBaliza, ",")
+                        If IsNumeric(MMB01Split(3)) Then
+                            MMB01Split(3) = CInt(MMB01Split(3))
+                        End If
+
+                        If IsNumeric(vTrama(3)) Then
+                            vTrama(3) = CInt(vTrama(3))
+                        End If
+
+                        If MMB01Split(2) = vTrama(2) Or MMB01Split(3).Trim = vTrama(3).Trim Then
+                            frmMain.lblTextoProgreso.Text = mvarCadenasRecursos(1039)
+                            MMB01_ProcesarEstadoBaliza(TramaMMB01_RespuestaEstadoBaliza)
+                            TramaMMB01_RespuestaEstadoBaliza = ""
                             MTU300_ComprobarRespuestaTrama = True
                         Else
                             MTU300_ComprobarRespuestaTrama = False

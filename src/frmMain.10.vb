@@ -352,6 +352,9 @@ Partial Public Class frmMain
     Private Sub mnuVerFabricante_Click(sender As Object, e As EventArgs) Handles mnuVerFabricante.Click
         TabFirmware.Parent = TabControlPrincipal
     End Sub
+    Private Sub OpcionesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpcionesToolStripMenuItem.Click
+        TabControlPrincipal.SelectedTab = tabConfiguracion
+    End Sub
     Private Sub mnuVerCoordinador_Click(sender As System.Object, e As System.EventArgs) Handles mnuVerCoordinador.Click
 
         If mnuVerCoordinador.Checked Then

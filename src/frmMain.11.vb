@@ -11,12 +11,10 @@ Partial Public Class frmMain             'SEGUNDA PARTE DEL FORMULARIO
 
 
         ' Only these three tabs save. With any other tab selected the menu does nothing. An
-        ' invalid form always stops the save here whatever the user answers, while the tab save
-        ' buttons go ahead on Yes.
+        ' invalid form saves on Yes and stops on No, as the tab save buttons do.
         Select Case TabControlPrincipal.SelectedTab.Name
             Case tabCoordinador.Name
-                If Not ComprobarFormularioTRNS() Then
-                    MsgBox(mvarCadenasRecursos(1005), MsgBoxStyle.YesNo)
+                If Not ComprobarFormularioTRNS() AndAlso MsgBox(mvarCadenasRecursos(1005), MsgBoxStyle.YesNo) = MsgBoxResult.No Then
                     Exit Sub
                 Else
                     MostrarBarraProgreso(True)
@@ -24,8 +22,7 @@ Partial Public Class frmMain             'SEGUNDA PARTE DEL FORMULARIO
                     MostrarBarraProgreso(False)
                 End If
             Case tabMMB02.Name
-                If Not MMB02_ComprobarFormulario() Then
-                    MsgBox(mvarCadenasRecursos(1005), MsgBoxStyle.YesNo)
+                If Not MMB02_ComprobarFormulario() AndAlso MsgBox(mvarCadenasRecursos(1005), MsgBoxStyle.YesNo) = MsgBoxResult.No Then
                     Exit Sub
                 Else
                     MostrarBarraProgreso(True)
@@ -36,8 +33,7 @@ Partial Public Class frmMain             'SEGUNDA PARTE DEL FORMULARIO
                 End If
 
             Case tabER.Name
-                If Not ComprobarFormularioMTU300() Then
-                    MsgBox(mvarCadenasRecursos(1005), MsgBoxStyle.YesNo)
+                If Not ComprobarFormularioMTU300() AndAlso MsgBox(mvarCadenasRecursos(1005), MsgBoxStyle.YesNo) = MsgBoxResult.No Then
                     Exit Sub
                 Else
                     MostrarBarraProgreso(True)

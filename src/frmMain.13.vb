@@ -389,13 +389,13 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub btnSimularRecepcionTramas_Click1(sender As Object, e As EventArgs) Handles btnSimularRecepcionTramas.Click
         Try
-            Dim tramas() As String = Split(txtSimulacionEntrada.Text, vbCrLf)
+            ' A line typed with Enter ends in LF alone under Mono, in CR LF under Windows.
+            Dim tramas() As String = Split(txtSimulacionEntrada.Text.Replace(vbCr, ""), vbLf)
             If tramas.Length = 1 Then
                 txtSimulacionEntrada.Text = ""
             Else
-                ' Skips past the first CrLf, which is two characters long, so the remaining lines
-                ' move up.
-                txtSimulacionEntrada.Text = Mid(txtSimulacionEntrada.Text, InStr(txtSimulacionEntrada.Text, vbCrLf) + 2)
+                ' Skips past the first line break, so the remaining lines move up.
+                txtSimulacionEntrada.Text = Mid(txtSimulacionEntrada.Text, InStr(txtSimulacionEntrada.Text, vbLf) + 1)
             End If
 
             If tramas(0).Length > 0 Then

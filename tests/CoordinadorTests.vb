@@ -301,7 +301,7 @@ Public Class CoordinadorTests
         Programa.Conectar()
         Dim equipo = Programa.Equipo
         Dim fuera = equipo.Balizas.Where(Function(b) b.EnRegistro).ToList()
-        Dim nuevas = {New DeviceStub.Baliza("MTU300", "DOS", 2), New DeviceStub.Baliza("MTU300", "CUATRO", 4)}
+        Dim nuevas = {New DeviceStub.Baliza("MTU300", "DOS", 2), New DeviceStub.Baliza("MTU300", "CUATRO", 4), New DeviceStub.Baliza("MMB01", "BOYA5", 5)}
         fuera.ForEach(Sub(b) b.EnRegistro = False)
         equipo.Balizas.AddRange(nuevas)
         Try
@@ -311,6 +311,7 @@ Public Class CoordinadorTests
                             F.btnActualizarRegistroTransceiver.PerformClick()
                             Assert.Empty(Programa.Mensajes)
                             Assert.Equal({"2", "4"}, Filas())
+                            Assert.Equal("BOYA5", F.txtEstadoMMB01Nombre.Text)
                             F.TabControlPrincipal.SelectedTab = F.tabEstadoER
                             Dim combo = F.cmbEstadoRegistroBalizas
                             Assert.Equal({"DOS  -  2", "CUATRO  -  4"}, combo.Items.Cast(Of String)())

@@ -375,6 +375,8 @@ Public Class MMB02Tests
                         Assert.Equal(39, f.dgvmmbEstadoMensaje8.Rows.Count)
                         Assert.Equal("-3.8200", f.dgvmmbEstadoMensaje8.Item("Colmsg8Valor", 2).Value)
                         Assert.Equal("43.4800", f.dgvmmbEstadoMensaje8.Item("Colmsg8Valor", 3).Value)
+                        Assert.Equal("FARO2", f.dgvmmbEstadoMensaje21.Item("Colmsg21Valor", 0).Value)
+                        Assert.Equal("43.4800", f.dgvmmbEstadoMensaje21.Item("Colmsg21Valor", 3).Value)
                     End Sub)
     End Sub
 

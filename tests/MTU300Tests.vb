@@ -364,10 +364,12 @@ Public Class MTU300Tests
             Programa.Ui(Sub() F.btnVerEstadoBaliza_MTU300.PerformClick())
             Programa.Ui(Sub()
                             Dim r = Fila("1")
+                            ' The grid pairs the characters as Estado ER does: 10 (MF12) in Column13, 11 and 12 in Column11 and 12.
+                            Dim columna = {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 13, 11, 12}
                             For i = 0 To 12
                                 Dim icono = If(b.Alarmas(i) = "1"c, F.pboxIconoRojo.Image, F.pboxIconoVerde.Image)
                                 Assert.Same(icono, CType(Programa.Control("pboxEstado" & (i + 1)), PictureBox).Image)
-                                Assert.Same(icono, r.Cells("Column" & (i + 1)).Value)
+                                Assert.Same(icono, r.Cells("Column" & columna(i)).Value)
                             Next
                             For i = 1 To 3
                                 Dim icono = If(b.Estado(i) = "1"c, F.pboxIconoVerde.Image, F.pboxIconoGris.Image)

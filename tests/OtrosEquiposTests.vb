@@ -193,6 +193,11 @@ Public Class OtrosEquiposTests
             Programa.Ui(Sub() Programa.Formulario.btnGrabarFirmware.PerformClick())
             Assert.Contains("OK (0)", Assert.Single(Programa.Mensajes))
             Assert.False(Programa.Ui(Function() Programa.Formulario.pnlBarraProgreso.Visible))
+            ' A wrong checksum (answer 1) is shown once; the one try then runs out its timeout.
+            baliza1.SumaFirmware = 1
+            Programa.Responder()
+            Programa.Ui(Sub() Programa.Formulario.btnGrabarFirmware.PerformClick())
+            Assert.Single(Programa.Mensajes, Function(m) m.Contains("Error de checksum(1)"))
         Finally
             File.Delete(fichero)
         End Try

@@ -114,7 +114,9 @@ Public Class ProgramaTests
         Dim entrada = "equipo:4700 - Oficina"
         Programa.Responder("Oficina")
         Programa.Ui(Sub()
-                        f.TabControlPrincipal.SelectedTab = f.tabConfiguracion
+                        f.TabControlPrincipal.SelectedTab = f.tabER
+                        f.OpcionesToolStripMenuItem.PerformClick()
+                        Assert.Same(f.tabConfiguracion, f.TabControlPrincipal.SelectedTab)
                         f.cboxListaIPsFavoritas.Text = "equipo"
                         f.nudConexionPuerto.Value = 4700
                         f.btnAnyadirIPFavorita.PerformClick()
@@ -248,6 +250,17 @@ Public Class ProgramaTests
                         Assert.Equal(45D, f.nudmmbMaximaTemperatura.Value)
                     End Sub)
         Assert.Empty(Programa.Mensajes)
+        ' Without a unit ID the check fails: Guardar asks (1005), saves on Yes and stops on No.
+        Dim sinId = Path.Combine(Path.GetDirectoryName(fichero), "sin_id.mmb")
+        For Each respuesta In {MsgBoxResult.No, MsgBoxResult.Yes}
+            Programa.Responder(MsgBoxResult.Ok, respuesta, sinId)
+            Programa.Ui(Sub()
+                            f.txtmmbIDFaro.Text = ""
+                            f.mnuGuardar.PerformClick()
+                        End Sub)
+            Assert.Contains(Programa.Mensajes, Function(m) m.Contains(Programa.Texto(1005)))
+            Assert.Equal(respuesta = MsgBoxResult.Yes, File.Exists(sinId))
+        Next
     End Sub
 
     <Fact>
@@ -272,7 +285,7 @@ Public Class ProgramaTests
                         f.chkAlmacenarEnFichero.Checked = True
                         ' A typed frame is processed as if received; a bad checksum is logged.
                         Global.Transceiver.Mod_ProcesarEntradas.TramaTRNS_RespuestaTelemando = ""
-                        f.txtSimulacionEntrada.Text = "$MT300,21,1*" & Global.Transceiver.Mod_Funciones.CheckSum("$MT300,21,1").Substring(1) & vbCrLf & "$MT300,21,2*00"
+                        f.txtSimulacionEntrada.Text = "$MT300,21,1*" & Global.Transceiver.Mod_Funciones.CheckSum("$MT300,21,1").Substring(1) & vbLf & "$MT300,21,2*00"
                         f.btnSimularRecepcionTramas.PerformClick()
                         f.btnSimularRecepcionTramas.PerformClick()
                         Assert.Equal("$MT300,21,1", Global.Transceiver.Mod_ProcesarEntradas.TramaTRNS_RespuestaTelemando)
