@@ -25,6 +25,8 @@ Public Class Baliza
     Public Rsi As Integer = 75
     Public Alarmas As String
     Public Estado As String
+    ' Layout of an MMB01's status report (field 7): "37" or "40".
+    Public Formato As String = "37"
 
     Public Sub New(tipo As String, nombre As String, numero As Integer)
         Me.Tipo = tipo

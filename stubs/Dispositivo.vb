@@ -51,7 +51,12 @@ Public Class Dispositivo
                 directoNombre = p(1).Trim
             ElseIf p.Length >= 3 Then
                 Dim b As New Baliza(p(0).Trim.ToUpper, p(1).Trim, CInt(Val(p(2))))
-                b.Ocupada = p.Length > 3 AndAlso p(3).Trim.ToUpper = "OCUPADA"
+                For Each x In p.Skip(3).Select(Function(s) s.Trim.ToUpper)
+                    If x = "OCUPADA" Then b.Ocupada = True
+                    ' The firmware is the third byte of the identity block.
+                    If x.StartsWith("FIRMWARE=") AndAlso b.Identidad()(0) >= 0 Then b.Mem(b.Identidad()(0) + 2) = CInt(Val(x.Substring(9))) And 255
+                    If x.StartsWith("FORMATO=") Then b.Formato = x.Substring(8)
+                Next
                 Balizas.Add(b)
             End If
         Next
@@ -225,12 +230,12 @@ Public Class Dispositivo
                 b.SumaFirmware += Guardar(b.Mem, Num(f, 4), Num(f, 5), f, 6, b.Identidad())
                 Return pre & "03," & nom & "," & numero & "," & Num(f, 4) & "," & Num(f, 5) & ",1"
             Case 5
-                ' MTU300 outputs 1-3 (group 1-3, action 0 off / 1 on) show in its state characters.
+                ' Outputs (action 0 off / 1 on) show in the state characters: MTU300 group 1-3 in
+                ' characters 1-3, MMB02 destination 1-10 (outputs 1-9, power output) in characters 0-9.
                 Dim g As Integer = Num(f, 4)
                 Dim a As String = Campo(f, 5)
-                If b.Tipo = "MTU300" AndAlso g >= 1 AndAlso g <= 3 AndAlso (a = "0" OrElse a = "1") Then
-                    b.Estado = b.Estado.Substring(0, g) & a & b.Estado.Substring(g + 1)
-                End If
+                Dim k As Integer = If(b.Tipo = "MTU300" AndAlso g <= 3, g, If(b.Tipo = "MMB02" AndAlso g <= 10, g - 1, -1))
+                If g >= 1 AndAlso k >= 0 AndAlso (a = "0" OrElse a = "1") Then b.Estado = b.Estado.Remove(k, 1).Insert(k, a)
                 Return pre & "05,1"
             Case 13
                 If b.Tipo <> "MMB02" Then Return ""
@@ -265,11 +270,18 @@ Public Class Dispositivo
         Dim t As DateTime = Reloj()
         Dim v As New List(Of String) From {b.Prefijo, cod, nom, num, t.ToString("ddMMyy", Inv), t.ToString("HHmmss", Inv), "0"}
         If b.Tipo = "MMB01" Then
-            ' Layout "37": positions in 1/600000 degree, QGPS x10, voltages x100, bit fields as numbers.
-            v.AddRange({"37", b.Numero.ToString(), t.ToString("MMddyyHHmm", Inv), CLng(b.Longitud * 600000).ToString(), CLng(b.Latitud * 600000).ToString(),
-                        b.Sats.ToString(), CInt(b.QGPS * 10).ToString(), b.Dist.ToString(), "0", "0", "1", CInt(b.Tension * 100).ToString(), "0", "0",
-                        "0", Convert.ToInt32(StrReverse(b.Estado.Substring(1)), 2).ToString(), Convert.ToInt32(StrReverse(b.Alarmas), 2).ToString(),
-                        "100", "1", "0", b.Rsi.ToString(), "0", "1"})
+            ' Layouts "37" and "40": positions in 1/600000 degree, QGPS x10, voltages and currents x100, bit fields as numbers.
+            Dim alarmas As String = Convert.ToInt32(StrReverse(b.Alarmas), 2).ToString()
+            v.AddRange({b.Formato, b.Numero.ToString(), t.ToString("MMddyyHHmm", Inv), CLng(b.Longitud * 600000).ToString(), CLng(b.Latitud * 600000).ToString(),
+                        b.Sats.ToString(), CInt(b.QGPS * 10).ToString(), b.Dist.ToString(), "0", "0", "1", CInt(b.Tension * 100).ToString()})
+            If b.Formato = "40" Then
+                ' LED current, temperature, panel currents, flash rhythm, alarms, states (bit 0 day, 1-3 states 1-3).
+                v.AddRange({CInt(b.Corriente * 100).ToString(), b.Temp.ToString(), CInt(b.IPanel * 100).ToString(), CInt(b.IAcum * 100).ToString(), "100",
+                            alarmas, Convert.ToInt32(StrReverse(b.Estado), 2).ToString()})
+            Else
+                v.AddRange({"0", "0", "0", Convert.ToInt32(StrReverse(b.Estado.Substring(1)), 2).ToString(), alarmas, "100", "1"})
+            End If
+            v.AddRange({"0", b.Rsi.ToString(), "0", "1"})
             Return String.Join(",", v)
         End If
         v.AddRange({GradMin(b.Latitud, 2), If(b.Latitud < 0, "S", "N"), GradMin(b.Longitud, 3), If(b.Longitud < 0, "W", "E"),

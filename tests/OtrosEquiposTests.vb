@@ -2,10 +2,10 @@
 <Collection("Programa")>
 Public Class OtrosEquiposTests
 
-    ' Asks for BOYA3's status with the given button, its battery set to the given voltage.
+    ' Asks for the status of the MMB01 with this number with the given button, its battery set to the given voltage.
     Private Shared Sub PedirEstadoMMB01(nombre As String, numero As String, tension As Double, coordinador As Boolean)
         Programa.Conectar()
-        Dim boya = Programa.Baliza("BOYA3")
+        Dim boya = Programa.Equipo.Balizas.First(Function(b) b.Tipo = "MMB01" AndAlso b.Numero = CInt(numero))
         Dim antes = boya.Tension
         boya.Tension = tension
         Try
@@ -31,6 +31,28 @@ Public Class OtrosEquiposTests
                         Assert.Equal("BOYA3", f.txtEstadoMMB01Nombre.Text)
                         Assert.Equal("11,87 V", f.txtMMB01EstadoVbat.Text)
                         Assert.Equal("-3,83º W", f.txtMMB01EstadoLongitud.Text)
+                    End Sub)
+    End Sub
+
+    ' BOYA5 reports in layout "40", which fills the MF12 half of the tab (the Estado12 controls).
+    <Fact>
+    Public Sub E1_Estado_en_formato_40()
+        Dim boya = Programa.Baliza("BOYA5")
+        boya.Alarmas = "01" & New String("0"c, 11)
+        Try
+            PedirEstadoMMB01("BOYA5", "5", 11.87, False)
+        Finally
+            boya.Alarmas = New String("0"c, 13)
+        End Try
+        Programa.Ui(Sub()
+                        Dim f = Programa.Formulario
+                        Assert.Equal("BOYA5", f.txtMMB01Estado12Nombre.Text)
+                        Assert.Equal("11,87 V", f.txtMMB01Estado12Vbat.Text)
+                        Assert.Equal("0,45 A", f.txtMMB01Estado12CorrienteLeds.Text)
+                        Assert.Equal("21 ºC", f.txtMMB01Estado12Temperatura.Text)
+                        Assert.Equal("Día", f.txtMMB01Estado12NocheDia.Text)
+                        Assert.Same(f.pboxIconoVerde.Image, f.pboxMMB01Estado12Alarma0.Image)
+                        Assert.Same(f.pboxIconoRojo.Image, f.pboxMMB01Estado12Alarma1.Image)
                     End Sub)
     End Sub
 
