@@ -659,7 +659,7 @@ Module Mod_MMB01_Main
     ''' Decides whether the stored reply answers the sent frame. If it does, it displays the reply
     ''' and consumes it. Types 1 and 12 are handled; every other type returns False.
     ''' </summary>
-    Private Function MMB01_ComprobarRespuestaTrama(Trama As String, TipoTrama As Integer) As Boolean
+    Friend Function MMB01_ComprobarRespuestaTrama(Trama As String, TipoTrama As Integer) As Boolean
         Try
             '    Extraer valores de la respuesta a la trama.
             Dim Valores() As String

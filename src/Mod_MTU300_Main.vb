@@ -660,24 +660,8 @@ Module Mod_MTU300_Main
                             MTU300_ComprobarRespuestaTrama = False
                         End If
                     Else
-                        Dim MMB01Split() As String
-                        MMB01Split = Split(TramaMMB01_RespuestaEstadoBaliza, ",")
-                        If IsNumeric(MMB01Split(3)) Then
-                            MMB01Split(3) = CInt(MMB01Split(3))
-                        End If
-
-                        If IsNumeric(vTrama(3)) Then
-                            vTrama(3) = CInt(vTrama(3))
-                        End If
-
-                        If MMB01Split(2) = vTrama(2) Or MMB01Split(3).Trim = vTrama(3).Trim Then
-                            frmMain.lblTextoProgreso.Text = mvarCadenasRecursos(1039)
-                            MMB01_ProcesarEstadoBaliza(TramaMMB01_RespuestaEstadoBaliza)
-                            TramaMMB01_RespuestaEstadoBaliza = ""
-                            MTU300_ComprobarRespuestaTrama = True
-                        Else
-                            MTU300_ComprobarRespuestaTrama = False
-                        End If
+                        ' The MMB01 module's own check applies the same name / number rule.
+                        MTU300_ComprobarRespuestaTrama = MMB01_ComprobarRespuestaTrama(Trama, 12)
                     End If
 
                 Case "01"
