@@ -398,7 +398,7 @@ Public Class MMB02Tests
         Assert.Contains(Programa.Mensajes, Function(m) m.Contains(Programa.Texto(1040)))
     End Sub
 
-    ' A beacon of this test's own, in the coordinator's registry, with its row in Resumen MMB02.
+    ' A beacon of this test's own, in the coordinator's registry.
     Private Shared Function BalizaPropia(nombre As String, numero As Integer) As DeviceStub.Baliza
         Dim b As New DeviceStub.Baliza("MMB02", nombre, numero)
         Programa.Equipo.Balizas.Add(b)

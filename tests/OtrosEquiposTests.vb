@@ -38,11 +38,12 @@ Public Class OtrosEquiposTests
     <Fact>
     Public Sub E1_Estado_en_formato_40()
         Dim boya = Programa.Baliza("BOYA5")
+        Dim alarmas = boya.Alarmas
         boya.Alarmas = "01" & New String("0"c, 11)
         Try
             PedirEstadoMMB01("BOYA5", "5", 11.87, False)
         Finally
-            boya.Alarmas = New String("0"c, 13)
+            boya.Alarmas = alarmas
         End Try
         Programa.Ui(Sub()
                         Dim f = Programa.Formulario
