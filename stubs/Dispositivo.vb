@@ -231,10 +231,11 @@ Public Class Dispositivo
                 Return pre & "03," & nom & "," & numero & "," & Num(f, 4) & "," & Num(f, 5) & ",1"
             Case 5
                 ' Outputs (action 0 off / 1 on) show in the state characters: MTU300 group 1-3 in
-                ' characters 1-3, MMB02 destination 1-10 (outputs 1-9, power output) in characters 0-9.
+                ' characters 1-3, MMB02 outputs 1-4 in characters 0-3, outputs 5-9 in characters 5-9 and
+                ' the power output (destination 10) in character 4.
                 Dim g As Integer = Num(f, 4)
                 Dim a As String = Campo(f, 5)
-                Dim k As Integer = If(b.Tipo = "MTU300" AndAlso g <= 3, g, If(b.Tipo = "MMB02" AndAlso g <= 10, g - 1, -1))
+                Dim k As Integer = If(b.Tipo = "MTU300" AndAlso g <= 3, g, If(b.Tipo = "MMB02" AndAlso g <= 10, If(g <= 4, g - 1, If(g = 10, 4, g)), -1))
                 If g >= 1 AndAlso k >= 0 AndAlso (a = "0" OrElse a = "1") Then b.Estado = b.Estado.Remove(k, 1).Insert(k, a)
                 Return pre & "05,1"
             Case 13
