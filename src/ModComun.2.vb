@@ -77,7 +77,7 @@ Partial Module ModComun
             If LlamadaMenu Then  'Abrir fichero desde el Formulario
                 ' Only the last three characters of the path choose the tab. For example,
                 ' "12345.coo" gives "coo".
-                mTipo = Microsoft.VisualBasic.Right(mLinea, 3) 'Leemos los 3 últimos caracteres  12345.coo
+                mTipo = LCase(Microsoft.VisualBasic.Right(mLinea, 3)) 'Leemos los 3 últimos caracteres  12345.coo
 
                 Select Case mTipo
                     Case "coo" 'tabCoordinador
@@ -129,7 +129,7 @@ Partial Module ModComun
                         ' Any text other than exactly "True" hides the control.
                         If TablaLista(2) = "True" Then mVisible = True Else mVisible = False
 
-                        mChecked = TablaLista(3)
+                        If TablaLista.Length > 3 Then mChecked = TablaLista(3) Else mChecked = ""
                     End If
 
                     Dim indexNodo As Integer = Nodos.Length - 1
@@ -183,10 +183,12 @@ Partial Module ModComun
             Next Linea
 
             ' After an MMB02 load, its inner tab and selector return to the first entry.
-            If mTabSelect.Name = frmMain.tabMMB02.Name Then
+            If Not IsNothing(mTabSelect) AndAlso mTabSelect.Name = frmMain.tabMMB02.Name Then
                 frmMain.TabEntradasExternas.SelectedIndex = 0
                 frmMain.lblmmbConfSalida9.SelectedIndex = 0
             End If
+
+            LeerParametrosDeArchivo = True
 
 
         Catch ex As Exception
@@ -223,7 +225,7 @@ Partial Module ModComun
     ''' decide. Any error, including an empty file, returns False.
     ''' </summary>
     Public Function VersionValidaDeFichero(ByVal File As String) As Boolean
-        Dim sR As IO.StreamReader
+        Dim sR As IO.StreamReader = Nothing
         Dim mVersion As String
         Dim Msg As String
 
@@ -247,6 +249,7 @@ Partial Module ModComun
             End If
 
         Catch ex As Exception
+            If Not IsNothing(sR) Then sR.Close()
             MsgBox("793 Error: " & ex.Message)
         End Try
     End Function
