@@ -75,9 +75,9 @@ Partial Module ModComun
         frmMain.GroupBox40.Text = mvarCadenasRecursos(29)
         frmMain.GroupBox60.Text = mvarCadenasRecursos(29)
         frmMain.GroupBox63.Text = mvarCadenasRecursos(29)
-        ' Assigning Text on rtxtLog replaces the whole content of the log box with entry 30. Any
-        ' log lines already shown, and their formatting, are discarded every time this runs.
-        frmMain.rtxtLog.Text = mvarCadenasRecursos(30)
+        ' Entry 30 is placed in rtxtLog only while the log box is empty, so log lines already
+        ' shown, and their formatting, are kept when the language changes.
+        If frmMain.rtxtLog.TextLength = 0 Then frmMain.rtxtLog.Text = mvarCadenasRecursos(30)
         frmMain.lblPorcentajeRadioModenActivoDesincrMin.Text = mvarCadenasRecursos(31)
         ' The menu captions take entries 32 to 41, except 35 and 36, which are never read by this
         ' procedure.
@@ -664,8 +664,8 @@ Partial Module ModComun
         frmMain.chkmmbEthernet2.Text = mvarCadenasRecursos(265)
         frmMain.chkmmbEthernet_LAN.Text = mvarCadenasRecursos(265)
         frmMain.chkmmbEthernet_Iridium.Text = mvarCadenasRecursos(265)
-        ' The export-log button reads entry 266. The log box itself was filled from entry 30
-        ' above.
+        ' The export-log button reads entry 266. The log box itself takes entry 30 above, only
+        ' while empty.
         frmMain.btnExportarLogADoc.Text = mvarCadenasRecursos(266)
         frmMain.TabPage36.Text = mvarCadenasRecursos(267)
         frmMain.TabPage42.Text = mvarCadenasRecursos(267)
