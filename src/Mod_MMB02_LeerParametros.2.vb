@@ -138,9 +138,9 @@ Partial Module Mod_MMB02_LeerParametros
                     valorHigh = CInt(Partes(34))
                     valorLow = CInt(Partes(35))
                     valorPuerto = (valorHigh * 256) + valorLow
-                    ' The test is strictly below 9999, so a PIN of 9999 or above leaves the field
+                    ' The test allows up to 9999, so a PIN above 9999 leaves the field
                     ' as it was.
-                    If valorPuerto < 9999 Then
+                    If valorPuerto <= 9999 Then
                         frmMain.nudmmbPIN1.Value = valorPuerto
                     End If
                     'PUK del SIM 2 Numérico 25857328 a 99.999.999 65537477 Error / OK
@@ -750,11 +750,11 @@ Partial Module Mod_MMB02_LeerParametros
                     'Mínima calidad HDOP 1 Numérico 1 a 250 4 precisión,
                     'equivalente a un HDOP de 4.0
                     If Partes(37).Length = 1 Then Partes(37) = "0" & Partes(37)
-                    ' The HDOP text keeps only the last two digits and puts a dot between them. 40
+                    ' The HDOP text puts a dot before the last digit. 40
                     ' shows as "4.0", 7 is padded to "07" and shows as "0.7", and 125 shows as
-                    ' "2.5". Partes(37) itself is overwritten by this step.
-                    Partes(37) = Partes(37).Substring(Partes(37).Length - 2)
-                    frmMain.txtmmbMinCalidadGPS.Text = Partes(37).Substring(0, 1) & "." & Partes(37).Substring(1, 1)
+                    ' "12.5". Partes(37) itself is overwritten by this step.
+                    Partes(37) = Partes(37).Insert(Partes(37).Length - 1, ".")
+                    frmMain.txtmmbMinCalidadGPS.Text = Partes(37)
                     'Mínima cantidad de satélites permitidos para HDOP 1 Numérico 1 a 30 4 satélites 4 satélites
                     frmMain.nudmmbMinCantidadSatelites.Value = CInt(Partes(38))
                     'Modo de desvío horario 1 Numérico 0 a 2 0 0 = default UTC
@@ -1103,12 +1103,12 @@ Partial Module Mod_MMB02_LeerParametros
                 'Valor del PIN del SIM 2 2 Numérico 0 a 9.999 2828
                 'PUK del SIM 2 4 Numérico 25857328 a 99.999.999 65537477 Error / OK
                 If CInt(Partes(5)) = 48 Then
-                    ' The SIM 2 PIN and PUK use the same byte order and limits as SIM 1: below
+                    ' The SIM 2 PIN and PUK use the same byte order and limits as SIM 1: at most
                     ' 9999 and at most 99999999.
                     valorHigh = CInt(Partes(6))
                     valorLow = CInt(Partes(7))
                     valorPuerto = (valorHigh * 256) + valorLow
-                    If valorPuerto < 9999 Then
+                    If valorPuerto <= 9999 Then
                         frmMain.nudmmbPIN2.Value = valorPuerto
                     End If
                     valorHigh = (CInt(Partes(8)) * 256) + (CInt(Partes(9)))
