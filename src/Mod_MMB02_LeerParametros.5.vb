@@ -197,8 +197,18 @@ Partial Module Mod_MMB02_LeerParametros
                     ' The name and number are sent exactly as typed, for example "$MTUPC,12,B1,5".
                     TramaEnviar(0) = "$MTUPC,12," & frmMain.txtMMBEstadoNombre.Text & "," & frmMain.txtMMBEstadoNumero.Text
 
+                    Dim strNombreDestino As String = frmMain.txtMMBEstadoNombre.Text
+                    Dim strNumeroDestino As String = frmMain.txtMMBEstadoNumero.Text
+                    Dim Estado As CheckState = frmMain.chkmmbEstadoConexionRS232.CheckState
+                    Dim Estado2 As CheckState = frmMain.chkmmbEstadoActualizacionAuto.CheckState
+
                     ' -- Limpiar campos
                     Borrar_Formulario(frmMain.tabEstadoMMB02) ' Limpiar el formulario de estado
+
+                    frmMain.chkmmbEstadoConexionRS232.CheckState = Estado
+                    frmMain.chkmmbEstadoActualizacionAuto.CheckState = Estado2
+                    frmMain.txtMMBEstadoNombre.Text = strNombreDestino
+                    frmMain.txtMMBEstadoNumero.Text = strNumeroDestino
 
                     ' -- Inicializar variable con la trama recibida
                     TramaMMB02_RespuestaEstadoBalizaMemoria = ""
