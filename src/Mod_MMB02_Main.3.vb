@@ -426,9 +426,9 @@ Partial Module Mod_MMB02_Main
             frmMain.txtMMBEstadoCorrientebaliza.Text = camposTrama(24) & " A"
             frmMain.txtmmbEstadoCPSolarInstantanea.Text = camposTrama(25) & " A"
             frmMain.txtmmbEstadoCPSolarAcumulada.Text = camposTrama(26) & " A/h"
-            ' Values above 128 are read as negative, magnitude value minus 128, e.g. 133 gives " -
-            ' 5 ºC". Exactly 128 and below are shown as positive, so 128 displays as "128 ºC".
-            If CInt(camposTrama(27)) > 128 Then
+            ' Values of 128 and above carry the sign bit, magnitude value minus 128, e.g. 133 gives
+            ' " - 5 ºC" and 128 gives " - 0 ºC". Values below 128 are shown as positive.
+            If CInt(camposTrama(27)) >= 128 Then
                 pTemp = 0
                 pTemp = CInt(camposTrama(27)) - 128
                 frmMain.txtMMBEstadoTemp.Text = " - " & CStr(pTemp) & " ºC"
