@@ -47,6 +47,7 @@ Partial Module Mod_MMB02_Main
                 If .txtmmbMinimaAnal2.TextLength = 0 And .txtmmbMinimaAnal2.Visible = True Then MsgBox(mvarCadenasRecursos(1011), MsgBoxStyle.Information, mvarCadenasRecursos(1045)) : .txtmmbMinimaAnal2.Focus() : Return False
                 If .txtmmbMinimaAnal3.TextLength = 0 And .txtmmbMinimaAnal3.Visible = True Then MsgBox(mvarCadenasRecursos(1011), MsgBoxStyle.Information, mvarCadenasRecursos(1045)) : .txtmmbMinimaAnal3.Focus() : Return False
                 If .txtmmbMinimaAnal4.TextLength = 0 And .txtmmbMinimaAnal4.Visible = True Then MsgBox(mvarCadenasRecursos(1011), MsgBoxStyle.Information, mvarCadenasRecursos(1045)) : .txtmmbMinimaAnal4.Focus() : Return False
+                If .txtmmbMinimaAnal5.TextLength = 0 And .txtmmbMinimaAnal5.Visible = True Then MsgBox(mvarCadenasRecursos(1011), MsgBoxStyle.Information, mvarCadenasRecursos(1045)) : .txtmmbMinimaAnal5.Focus() : Return False
                 If .txtmmbMinimaAnal6.TextLength = 0 And .txtmmbMinimaAnal6.Visible = True Then MsgBox(mvarCadenasRecursos(1011), MsgBoxStyle.Information, mvarCadenasRecursos(1045)) : .txtmmbMinimaAnal6.Focus() : Return False
                 If .txtmmbMinimaAnalAP.TextLength = 0 And .txtmmbMinimaAnalAP.Visible = True Then MsgBox(mvarCadenasRecursos(1011), MsgBoxStyle.Information, mvarCadenasRecursos(1045)) : .txtmmbMinimaAnalAP.Focus() : Return False
 
