@@ -54,7 +54,7 @@ Partial Module Mod_MMB02_Main
 
                     ' The deadline is kept as formatted text. The check below compares the text,
                     ' so both sides must use this same format.
-                    Horaincio = (Now.AddMilliseconds(TiempoEsperaMs).ToString("dd/MM/yyyy HH:mm:ss.fff"))
+                    Horaincio = (Now.AddMilliseconds(TiempoEsperaMs).ToString("yyyy/MM/dd HH:mm:ss.fff"))
 
                     ' DoEvents keeps the form's events running, which is how the reply buffers get
                     ' filled while this loop waits.
@@ -62,8 +62,8 @@ Partial Module Mod_MMB02_Main
                         My.Application.DoEvents()
                         'CONDICIONES PARA SALIR
                         If mvarAbortarProcesoActualBP = True Then
-                            ' Exit For here leaves the retry loop, not the frame loop, so the next
-                            ' frame is still sent once before the abort is seen again.
+                            ' Exit For here leaves the retry loop; the check after that loop then
+                            ' leaves the frame loop as well.
                             Exit For
                         End If
                         'CONDICIONES PARA REINTENTAR_
@@ -80,10 +80,10 @@ Partial Module Mod_MMB02_Main
                         ' restarts a full timeout from now, so a busy beacon can keep the wait
                         ' open.
                         If MMB02_ComprobarCondicionesParaContinuar() = False Then
-                            Horaincio = Now.AddMilliseconds(TiempoEsperaMs).ToString("dd/MM/yyyy HH:mm:ss.fff")
+                            Horaincio = Now.AddMilliseconds(TiempoEsperaMs).ToString("yyyy/MM/dd HH:mm:ss.fff")
                         End If
 
-                        If Now.ToString("dd/MM/yyyy HH:mm:ss.fff") > Horaincio And RespuestaRecibida = False Then
+                        If Now.ToString("yyyy/MM/dd HH:mm:ss.fff") > Horaincio And RespuestaRecibida = False Then
                             frmMain.Logear("", " - Timeout superado a la espera de respuesta -", Color.Red)
 
                             ' A frame counts as failed only when its last attempt times out.
@@ -102,6 +102,9 @@ Partial Module Mod_MMB02_Main
                     ' the loop before it.
                     Call RetardoGPRS(1000)
                 Next
+                If mvarAbortarProcesoActualBP = True Then
+                    Exit For
+                End If
             Next
             MostrarBarraProgreso(False)
 
