@@ -449,17 +449,18 @@ Module Mod_MTU300_Main
                     ' The deadline is the current time plus the timeout, kept as text. The check
                     ' below compares it as text against the current time in the same format, so
                     ' both format strings must stay identical.
-                    mStrTimeOut = mDatTimeOut.ToString("dd/MM/yyyy HH:mm:ss.fff")
+                    mStrTimeOut = mDatTimeOut.ToString("yyyy/MM/dd HH:mm:ss.fff")
 
                     While Not mBolRespuestaOK
                         ' Reply buffers are only read in this loop. DoEvents keeps the form
                         ' responsive and lets queued events run while waiting, including an abort
                         ' request.
                         My.Application.DoEvents()
-                        ' Exit For leaves only the retry loop, so the outer loop moves on to the
-                        ' next frame.
+                        ' An abort request stops the whole vector, so no further frames are
+                        ' sent.
                         If mvarAbortarProcesoActualBP = True Then
-                            Exit For
+                            MostrarBarraProgreso(False)
+                            Exit Sub
                         End If
                         ' On a match this Exit For also leaves the retry loop. The one-second
                         ' pause after the wait is therefore only applied between retries that
@@ -475,7 +476,7 @@ Module Mod_MTU300_Main
                                 If MsgBox(mvarCadenasRecursos(1048), MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                                     mDatTimeOut = Now
                                     mDatTimeOut = mDatTimeOut.AddMilliseconds(mLngTimeOut)
-                                    mStrTimeOut = mDatTimeOut.ToString("dd/MM/yyyy HH:mm:ss.fff")
+                                    mStrTimeOut = mDatTimeOut.ToString("yyyy/MM/dd HH:mm:ss.fff")
                                 Else
                                     MostrarBarraProgreso(False)
                                     Exit Sub
@@ -483,7 +484,7 @@ Module Mod_MTU300_Main
                             End If
                         End If
                         'si no ha habido respuesta: timeOut
-                        If Now.ToString("dd/MM/yyyy HH:mm:ss.fff") > mStrTimeOut And Not mBolRespuestaOK Then
+                        If Now.ToString("yyyy/MM/dd HH:mm:ss.fff") > mStrTimeOut And Not mBolRespuestaOK Then
                             frmMain.Logear("", " - Timeout superado a la espera de respuesta -", Drawing.Color.Red)
                             ' Setting the flag only ends the wait. The frame is then sent again on
                             ' the next retry, and a failure is counted only on the final retry.
