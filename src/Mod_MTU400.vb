@@ -91,9 +91,9 @@ Module Mod_MTU400
                         My.Application.DoEvents()
 
                         If mvarAbortarProcesoActualBP = True Then
-                            ' The label parar sits just before the outer Next, so both jumps leave
-                            ' the retry loop and move on to the next frame.
-                            GoTo parar
+                            ' The label abortar sits just after the outer Next, so an abort leaves
+                            ' both loops and no further frame is sent.
+                            GoTo abortar
                         End If
 
                         If MTU400_ComprobarRespuestaTrama(VectorTramasMTU400(i), TipoTrama) = True Then
@@ -123,6 +123,8 @@ Module Mod_MTU400
 parar:
 
             Next
+
+abortar:
 
             Call MostrarBarraProgreso(False)
 
