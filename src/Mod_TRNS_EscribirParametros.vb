@@ -6,9 +6,8 @@ Module Mod_TRNS_EscribirParametros
         Try
             If Not ComprobarFormularioTRNS() Then Exit Sub
 
-            ' Errors here are caught and reported inside the called routine, which then returns
-            ' normally. So the confirmation below is still sent when building or sending these
-            ' frames fails.
+            ' Errors here are reported inside the called routine and then passed on. So the
+            ' confirmation below is not sent when building or sending these frames fails.
             TRNS_EscribirMemoriaTransceiver_ParametrosGenerales()
             TRNS_EnviarTramaConfirmacionActualizacionParametros()
 
@@ -520,6 +519,7 @@ Module Mod_TRNS_EscribirParametros
             TRNS_Enviar_VectorTramasYProcesarRespuesta(vTramas, "11")
         Catch ex As Exception
             MsgBox("649 Error:" + Err.Description, MsgBoxStyle.Critical)
+            Throw
         End Try
 
     End Sub
