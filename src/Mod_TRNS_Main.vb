@@ -154,7 +154,7 @@ Module Mod_TRNS_Main
                     'Calculo el tiempo al que tendre que comprobar 
                     Dim fechaComprobacion As DateTime = Now
                     fechaComprobacion = fechaComprobacion.AddMilliseconds(TimeOut)
-                    timeoutCtrl = fechaComprobacion.ToString("dd/MM/yyyy HH:mm:ss.fff")
+                    timeoutCtrl = fechaComprobacion.ToString("yyyy/MM/dd HH:mm:ss.fff")
 
                     'Visualizo en la barra de progreso el proceso
                     frmMain.lblTextoProgreso.Text = mvarCadenasRecursos(1032) & i + 1 & "\" & VectorTramas.Length & mvarCadenasRecursos(1033) & " " & IntentosActual + 1 & "\" & MaxRetries
@@ -168,8 +168,7 @@ Module Mod_TRNS_Main
                         'Comprobar si se ha dado la orden de abortar el proceso actual
                         If mvarAbortarProcesoActualBP = True Then
                             ' This Exit For leaves only the retry loop of the current frame; the
-                            ' outer loop still moves on to the next frame, which is sent before
-                            ' the abort flag is checked again.
+                            ' abort flag is checked again right after it to leave the frame loop.
                             Exit For
                         End If
 
@@ -186,7 +185,7 @@ Module Mod_TRNS_Main
                         fechaComprobacion = Now
                         ' The deadline and the current time are compared as formatted text, not as
                         ' DateTime values, so both sides must keep exactly the same format string.
-                        If fechaComprobacion.ToString("dd/MM/yyyy HH:mm:ss.fff") > timeoutCtrl And cmdOK = False Then
+                        If fechaComprobacion.ToString("yyyy/MM/dd HH:mm:ss.fff") > timeoutCtrl And cmdOK = False Then
 
                             frmMain.Logear("", " - Timeout superado a la espera de respuesta -", Color.Red)
 
@@ -208,6 +207,10 @@ Module Mod_TRNS_Main
                     Call RetardoGPRS(1000)
 
                 Next
+
+                If mvarAbortarProcesoActualBP = True Then
+                    Exit For
+                End If
 
             Next
 
