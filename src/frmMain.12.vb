@@ -387,6 +387,7 @@ Partial Public Class frmMain
                 Else
                     MsgBox(mvarCadenasRecursos(1017), MsgBoxStyle.Critical, "Error")
                 End If
+                Call MostrarBarraProgreso(False)
 
             Else
                 MsgBox(mvarCadenasRecursos(1003), MsgBoxStyle.Critical, "Error")
@@ -628,13 +629,14 @@ Partial Public Class frmMain
 #Region " MTU400 - MTU Manual "
 
     Private Sub btnMtu400AbrirFichero_Click(sender As Object, e As EventArgs) Handles btnMtu400AbrirFichero.Click
-        ' Errors are ignored here without any message.
+        ' Errors hide the progress bar and are reported to the user.
         Try
             Call MostrarBarraProgreso(True)
             Call LeerParametrosDeArchivo(False)
             Call MostrarBarraProgreso(False)
         Catch ex As Exception
-
+            Call MostrarBarraProgreso(False)
+            MsgBox("Error: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
@@ -652,6 +654,8 @@ Partial Public Class frmMain
             Call MostrarBarraProgreso(False)
 
         Catch ex As Exception
+            Call MostrarBarraProgreso(False)
+            MsgBox("Error: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
