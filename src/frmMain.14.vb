@@ -135,7 +135,7 @@ Partial Public Class frmMain
                     Exit Sub
                 End If
                 ' Column 0 holds the row address and columns 1 to 16 hold the 16 bytes of that
-                ' row. Every byte must be numeric and not above 255 before anything is written. If
+                ' row. Every byte must be numeric and within 0 to 255 before anything is written. If
                 ' the grid has no rows, the loop does not run and the write goes ahead.
                 For i = 0 To dgvMemoriaRadio.Rows.Count - 1
                     For y = 1 To 16 'empezamos por la segunda columna porque la primera es la direccion
@@ -143,7 +143,7 @@ Partial Public Class frmMain
                             ' The row and column reported are the zero-based loop indexes i and y.
                             MsgBox(mvarCadenasRecursos(1024) & " " & i & " " & mvarCadenasRecursos(1025) & " " & y, , )
                             Exit Sub
-                        ElseIf CInt(dgvMemoriaRadio.Item(y, i).Value) > 255 Then
+                        ElseIf CInt(dgvMemoriaRadio.Item(y, i).Value) > 255 Or CInt(dgvMemoriaRadio.Item(y, i).Value) < 0 Then
                             MsgBox(mvarCadenasRecursos(1024) & " " & i & " " & mvarCadenasRecursos(1025) & " " & y & mvarCadenasRecursos(1026), , )
                             Exit Sub
                         End If
@@ -158,6 +158,8 @@ Partial Public Class frmMain
                 btnConfirmarConfiguracionRadio.Enabled = True
             End If
         Catch ex As Exception
+            mostrarBarraProgreso(False)
+            MsgBox("Error: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
@@ -182,6 +184,8 @@ Partial Public Class frmMain
                 mostrarBarraProgreso(False)
             End If
         Catch ex As Exception
+            mostrarBarraProgreso(False)
+            MsgBox("Error: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
@@ -205,6 +209,8 @@ Partial Public Class frmMain
                 mostrarBarraProgreso(False)
             End If
         Catch ex As Exception
+            mostrarBarraProgreso(False)
+            MsgBox("Error: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
@@ -223,7 +229,7 @@ Partial Public Class frmMain
                         If IsNumeric(dgvCalibracionRadio.Item(y, i).Value) = False Then
                             MsgBox(mvarCadenasRecursos(1024) & " " & i & " " & mvarCadenasRecursos(1025) & " " & y, , )
                             Exit Sub
-                        ElseIf CInt(dgvCalibracionRadio.Item(y, i).Value) > 255 Then
+                        ElseIf CInt(dgvCalibracionRadio.Item(y, i).Value) > 255 Or CInt(dgvCalibracionRadio.Item(y, i).Value) < 0 Then
                             MsgBox(mvarCadenasRecursos(1024) & " " & i & " " & mvarCadenasRecursos(1025) & " " & y & mvarCadenasRecursos(1026), , )
                             Exit Sub
                         End If
@@ -238,6 +244,7 @@ Partial Public Class frmMain
                 btnConfirmarCalibracionRadio.Enabled = True
             End If
         Catch ex As Exception
+            mostrarBarraProgreso(False)
             MsgBox("3080 Error" & Err.Description, MsgBoxStyle.Critical)
         End Try
 
@@ -316,6 +323,8 @@ Partial Public Class frmMain
                 mostrarBarraProgreso(False)
             End If
         Catch ex As Exception
+            mostrarBarraProgreso(False)
+            MsgBox("Error: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
@@ -339,7 +348,7 @@ Partial Public Class frmMain
                         If IsNumeric(dgvMemoriaRadioCoordinador.Item(y, i).Value) = False Then
                             MsgBox(mvarCadenasRecursos(1024) & " " & i & " " & mvarCadenasRecursos(1025) & " " & y, , )
                             Exit Sub
-                        ElseIf CInt(dgvMemoriaRadioCoordinador.Item(y, i).Value) > 255 Then
+                        ElseIf CInt(dgvMemoriaRadioCoordinador.Item(y, i).Value) > 255 Or CInt(dgvMemoriaRadioCoordinador.Item(y, i).Value) < 0 Then
                             MsgBox(mvarCadenasRecursos(1024) & " " & i & " " & mvarCadenasRecursos(1025) & " " & y & " " & mvarCadenasRecursos(1026), , )
                             Exit Sub
                         End If
@@ -354,6 +363,8 @@ Partial Public Class frmMain
                 btnConfirmarConfiguracionRadioCoordinador.Enabled = True
             End If
         Catch ex As Exception
+            mostrarBarraProgreso(False)
+            MsgBox("Error: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
@@ -373,6 +384,7 @@ Partial Public Class frmMain
             TRNS_Enviar_VectorTramasYProcesarRespuesta(VectorTramas, "21")
             mostrarBarraProgreso(False)
         Catch ex As Exception
+            mostrarBarraProgreso(False)
             MsgBox("3177 Error: " & Err.Description, MsgBoxStyle.Critical)
         End Try
     End Sub
@@ -414,6 +426,8 @@ Partial Public Class frmMain
                 mostrarBarraProgreso(False)
             End If
         Catch ex As Exception
+            mostrarBarraProgreso(False)
+            MsgBox("Error: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 End Class
