@@ -44,8 +44,8 @@ Partial Public Class frmMain
                         End If
 
 
-                        ' Every value must fit in a byte, so anything above 255 stops the write.
-                        If CInt(dgvCalibracionRadioCoordinador.Item(Columna, Fila).Value) > 255 Then
+                        ' Every value must fit in a byte, so anything below 0 or above 255 stops the write.
+                        If CInt(dgvCalibracionRadioCoordinador.Item(Columna, Fila).Value) > 255 Or CInt(dgvCalibracionRadioCoordinador.Item(Columna, Fila).Value) < 0 Then
                             MsgBox(mvarCadenasRecursos(1024) & " " & Fila & " " & mvarCadenasRecursos(1025) & " " & Columna & " " & mvarCadenasRecursos(1026))
                             Exit Sub
                         End If
@@ -69,6 +69,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
+            MostrarBarraProgreso(False)
             MsgBox("3254 Error : " & Err.Description, MsgBoxStyle.Critical)
         End Try
 
@@ -153,15 +154,16 @@ Partial Public Class frmMain
 
     Private Sub cboxListaIPsFavoritas_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cboxListaIPsFavoritas.SelectedIndexChanged
 
-        Dim puntos = InStr(cboxListaIPsFavoritas.SelectedItem, ":")
+        Dim espacio = InStr(cboxListaIPsFavoritas.SelectedItem, " ")
+        Dim puntos = If(espacio > 0, InStrRev(cboxListaIPsFavoritas.SelectedItem, ":", espacio), InStrRev(cboxListaIPsFavoritas.SelectedItem, ":"))
 
         If Not puntos > 0 Then
             Return
         End If
 
-        ' The entry has the form "host:port - alias". The port is the text between the first ":"
-        ' and the first space. For "host:5000 - Casa" that is Mid from position 6 with length 10 -
-        ' 5 - 1 = 4, which gives "5000".
+        ' The entry has the form "host:port - alias". The port is the text between the last ":"
+        ' before the first space and that space. For "host:5000 - Casa" that is Mid from position
+        ' 6 with length 10 - 5 - 1 = 4, which gives "5000".
         Dim puerto As Integer = Mid(cboxListaIPsFavoritas.SelectedItem, puntos + 1, InStr(cboxListaIPsFavoritas.SelectedItem, " ") - puntos - 1)
 
         nudConexionPuerto.Value = puerto
