@@ -483,7 +483,7 @@ Partial Class frmMain
         'nudConexionPuerto
         '
         Me.nudConexionPuerto.Location = New System.Drawing.Point(91, 155)
-        Me.nudConexionPuerto.Maximum = New Decimal(New Integer() {65533, 0, 0, 0})
+        Me.nudConexionPuerto.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.nudConexionPuerto.Name = "nudConexionPuerto"
         Me.nudConexionPuerto.Size = New System.Drawing.Size(57, 20)
         Me.nudConexionPuerto.TabIndex = 4
