@@ -322,7 +322,7 @@ Partial Class frmMain
         Me.lbltrnsDNS2.Name = "lbltrnsDNS2"
         Me.lbltrnsDNS2.Size = New Size(42, 13)
         Me.lbltrnsDNS2.TabIndex = 86
-        Me.lbltrnsDNS2.Text = "DNS 1:"
+        Me.lbltrnsDNS2.Text = "DNS 2:"
         '
         'txttrnsDireccionGPRS
         '
