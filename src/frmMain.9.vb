@@ -459,11 +459,6 @@ Partial Public Class frmMain
                     Logear("", vbCrLf & " ---| Pendiente |---: " & BufferDeEntrada, Color.Gray)
                 End If
 
-                If mvarTipo_Conexion = TipoConexion.COM Then
-                    ' Bytes still waiting in the serial driver are thrown away here, so after a
-                    ' frame only what was already appended to the buffer is kept.
-                    ComActivo.DiscardInBuffer()
-                End If
                 RaiseEvent DatosRecibidos(ProcesoNEMA)
                 ' Recursing with no new data extracts any further complete frames already
                 ' buffered. It stops when neither branch finds a complete frame.
