@@ -91,14 +91,18 @@ Module Mod_TRNS_LeerParametros
                 ' Either a name or a number is enough. With both boxes empty, only resource
                 ' message 1017 is shown and nothing is sent.
                 If frmMain.txtEstadoNombre.TextLength > 0 Or frmMain.txtEstadoNumero.TextLength > 0 Then
-                    ' Both texts are copied before the tab is cleared and written back afterwards.
-                    ' Clearing tabEstadoER first would otherwise empty the boxes the request is
-                    ' built from.
+                    ' Both texts and both check boxes are copied before the tab is cleared and
+                    ' written back afterwards. Clearing tabEstadoER first would otherwise empty the
+                    ' boxes the request is built from.
                     nombreBaliza = frmMain.txtEstadoNombre.Text
                     numeroBaliza = frmMain.txtEstadoNumero.Text
+                    Dim mCKState As CheckState = frmMain.chkMtu300EstadoConexion232.CheckState
+                    Dim mChkActualizacionAutomatica As CheckState = frmMain.chkEstadoActualizacionAutomatica.CheckState
                     Borrar_Formulario(frmMain.tabEstadoER)
                     frmMain.txtEstadoNombre.Text = nombreBaliza
                     frmMain.txtEstadoNumero.Text = numeroBaliza
+                    frmMain.chkMtu300EstadoConexion232.CheckState = mCKState
+                    frmMain.chkEstadoActualizacionAutomatica.CheckState = mChkActualizacionAutomatica
                     Dim tramasIn(0) As String
                     ' Builds "$MTUPC,12,name,number". An empty box gives an empty field, as in
                     ' "$MTUPC,12,,5", and a comma typed into either box adds an extra field.
