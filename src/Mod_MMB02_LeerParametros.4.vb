@@ -217,9 +217,9 @@ Partial Module Mod_MMB02_LeerParametros
             frmMain.dgvMMBEstado.Item(contador_columnas, fila).Value = arrayDatos(26) + " A/h"
             contador_columnas = contador_columnas + 1
             'La que indica la temperatura
-            If CType(arrayDatos(27), Integer) > 128 Then
-                ' Values over 128 are shown as negative after subtracting 128, so 133 gives " - 5
-                ' ºC". 128 itself is not over the limit and shows "128 ºC".
+            If CType(arrayDatos(27), Integer) >= 128 Then
+                ' Values of 128 and above are shown as negative after subtracting 128, so 133
+                ' gives " - 5 ºC" and 128 gives " - 0 ºC".
                 Dim temperaturanegativa As Integer = 0
                 temperaturanegativa = CType(arrayDatos(27), Integer) - 128
                 frmMain.dgvMMBEstado.Item(contador_columnas, fila).Value = " - " + CType(temperaturanegativa, String) + " ºC"

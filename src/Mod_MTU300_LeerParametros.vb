@@ -628,8 +628,8 @@ Module Mod_MTU300_LeerParametros
                 .Cells("colCbat").Value = mS(17) & " A"
                 .Cells("colPanSolAcum").Value = mS(18) & " A"
                 .Cells("colCPanSol").Value = mS(19) & " A"
-                ' Por encima de 128 la temperatura es negativa
-                If CInt(mS(20)) > 128 Then
+                ' Desde 128 la temperatura es negativa
+                If CInt(mS(20)) >= 128 Then
                     .Cells("colTemp").Value = " - " & CStr(CInt(mS(20)) - 128) & " ºC"
                 Else
                     .Cells("colTemp").Value = mS(20) & " ºC"

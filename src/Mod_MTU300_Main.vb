@@ -896,9 +896,9 @@ Module Mod_MTU300_Main
             frmMain.txtEstadoPanelAcumulado.Text = mS(18) & " A"
             frmMain.txtEstadoPanelInstantaneo.Text = mS(19) & " A"
 
-            ' Values above 128 are negative temperatures offset by 128. Example: 133 shows as - 5
-            ' ºC. 128 itself is shown as 128.
-            If CInt(mS(20)) > 128 Then
+            ' Values of 128 and above are negative temperatures offset by 128. Example: 133 shows
+            ' as - 5 ºC and 128 as - 0 ºC.
+            If CInt(mS(20)) >= 128 Then
                 Dim mIntTemp As Integer = 0
                 mIntTemp = CInt(mS(20)) - 128
                 frmMain.txtEstadoTemp.Text = " - " & CStr(mIntTemp) & " ºC"
