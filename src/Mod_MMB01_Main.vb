@@ -567,15 +567,15 @@ Module Mod_MMB01_Main
 
                         ' The deadline is kept as text in this exact format. The timeout test
                         ' below compares text, so both sides must use the same format string.
-                        TimeOutMax = Now.AddMilliseconds(TimeOut).ToString("dd/MM/yyyy HH:mm:ss.fff")
+                        TimeOutMax = Now.AddMilliseconds(TimeOut).ToString("yyyy/MM/dd HH:mm:ss.fff")
 
                         ' El fin del reintento se puede producir por respuesta a la trama o timeout.
                         While FlagRespuesta = False
 
                             ' Permitir al Operador abortar el proceso.
                             Application.DoEvents()
-                        ' Exit For leaves only the retry loop for the current frame. The next
-                        ' frame in the vector is still sent, and the one-second pause is skipped.
+                        ' Exit For leaves the retry loop for the current frame, skipping the
+                        ' one-second pause; the check after that loop then leaves the frame loop.
                         If mvarAbortarProcesoActualBP = True Then
 
                             Exit For
@@ -590,10 +590,10 @@ Module Mod_MMB01_Main
                             ' A False result (busy beacon, or an error in the check) restarts the
                             ' full timeout instead of ending the attempt.
                             If Not MMB01_ComprobarCondicionesParaContinuar() Then
-                                TimeOutMax = Now.AddMilliseconds(TimeOut).ToString("dd/MM/yyyy HH:mm:ss.fff")
+                                TimeOutMax = Now.AddMilliseconds(TimeOut).ToString("yyyy/MM/dd HH:mm:ss.fff")
                             End If
                             'T.O'
-                            If Now.ToString("dd/MM/yyyy HH:mm:ss.fff") > TimeOutMax And FlagRespuesta = False Then
+                            If Now.ToString("yyyy/MM/dd HH:mm:ss.fff") > TimeOutMax And FlagRespuesta = False Then
                                 frmMain.Logear("", " - Timeout superado a la espera de respuesta -", Color.Red)
                                 ' A failure is counted only when the last attempt times out. With
                                 ' 3 retries, a frame that times out twice and then answers counts
@@ -611,6 +611,9 @@ Module Mod_MMB01_Main
                         ' Fin de la espera a Respuesta a Trama.
 
                     Next
+                    If mvarAbortarProcesoActualBP = True Then
+                        Exit For
+                    End If
                 Next
                 ' Restaurar ventana de progreso.
                 MostrarBarraProgreso(False)
