@@ -279,13 +279,13 @@ Partial Public Class frmMain
                     End If
 
                     Dim mvarDir As String
-                    ' When the chosen favourite holds "host:port", only the part before ':' is
-                    ' used; for example, "equipo:5000" gives "equipo". The port always comes from
-                    ' nudConexionPuerto.
+                    ' When the chosen favourite holds "host:port", only the part before the last
+                    ' ':' ahead of the first space is used; for example, "equipo:5000 - Casa"
+                    ' gives "equipo". The port always comes from nudConexionPuerto.
                     If InStr(CStr(cboxListaIPsFavoritas.SelectedItem), ":") = 0 Then
                         mvarDir = cboxListaIPsFavoritas.Text
                     Else
-                        mvarDir = Mid(cboxListaIPsFavoritas.Text, 1, InStr(cboxListaIPsFavoritas.Text, ":") - 1)
+                        mvarDir = Mid(cboxListaIPsFavoritas.Text, 1, InStrRev(cboxListaIPsFavoritas.Text, ":", InStr(cboxListaIPsFavoritas.Text & " ", " ")) - 1)
                     End If
                     Dim mvarPuerto As Integer = nudConexionPuerto.Value
                     If ConectarTcp(mvarDir, mvarPuerto) Then
