@@ -150,6 +150,13 @@ Public Class CoordinadorTests
                         Assert.Equal(2, Programa.Mensajes.Count)
                         Assert.Contains("(0-255)", Programa.Mensajes(1))
                         Assert.Equal(0, Programa.Equipo.Coord(14) + Programa.Equipo.Coord(15))
+                        ' With no sign for the time offset the frames are not built, and the update
+                        ' is not confirmed.
+                        F.txttrnsRadioModemInicial.Text = "7"
+                        F.cmbtrnsSignoDesvio.SelectedIndex = -1
+                        Programa.Responder(MsgBoxResult.Yes)
+                        F.btnEscribirMemoriaTransceiver.PerformClick()
+                        Assert.False(Dijo(1085), String.Join(" | ", Programa.Mensajes))
                     End Sub)
     End Sub
 

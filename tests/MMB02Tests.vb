@@ -289,8 +289,13 @@ Public Class MMB02Tests
                             Assert.Equal(f.cmbmmbCorrienteBaliza.Items(1), f.dgvMMBEstado.Columns(49).HeaderText)
                         End Sub)
             Programa.Baliza("FARO2").Tension = 11.5
+            Programa.Ui(Sub() f.chkmmbEstadoActualizacionAuto.Checked = True)
             PedirEstado(Function(x) x.btnVerEstadoMemoriaBal_MMB02)
-            Programa.Ui(Sub() Assert.Equal("11.50 V", f.txtMMBEstadoTension.Text))
+            Programa.Ui(Sub()
+                            Assert.Equal("11.50 V", f.txtMMBEstadoTension.Text)
+                            Assert.True(f.chkmmbEstadoActualizacionAuto.Checked)
+                            f.chkmmbEstadoActualizacionAuto.Checked = False
+                        End Sub)
             ' Picking the beacon in the registry combo asks for its status.
             Programa.Baliza("FARO2").Tension = 13.1
             Programa.Ui(Sub()

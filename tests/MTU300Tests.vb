@@ -400,6 +400,11 @@ Public Class MTU300Tests
                             Assert.Equal("BALIZA1", F.txtEstadoNombre.Text)
                             Assert.Equal("33 RPM", F.txtEstadoRevoluciones.Text)
                             Assert.Equal("33 RPM", Fila("1").Cells("colRev").Value)
+                            ' The automatic-update box stays as it was.
+                            F.chkEstadoActualizacionAutomatica.Checked = True
+                            F.btnMTU300EstadoTransceiver.PerformClick()
+                            Assert.True(F.chkEstadoActualizacionAutomatica.Checked)
+                            F.chkEstadoActualizacionAutomatica.Checked = False
                         End Sub)
         Finally
             b.Rpm = rpm

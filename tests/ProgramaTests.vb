@@ -96,6 +96,7 @@ Public Class ProgramaTests
                         ' Reloading the texts while connected keeps the caption that disconnects.
                         f.mnuIdiomas.DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = "Español").PerformClick()
                         Assert.Equal("Desconectar", f.btnConectar.Text)
+                        Assert.Contains("Conexión abierta con el host 127.0.0.1", f.rtxtLog.Text)
                         f.btnConectar.PerformClick()
                         Assert.Equal("Conectar", f.btnConectar.Text)
                         Assert.False(f.tabER.Enabled)
@@ -248,6 +249,16 @@ Public Class ProgramaTests
         Programa.Ui(Sub()
                         f.mnuAbrir.PerformClick()
                         Assert.Equal(45D, f.nudmmbMaximaTemperatura.Value)
+                    End Sub)
+        Assert.Empty(Programa.Mensajes)
+        ' An upper-case extension picks the tab all the same.
+        Dim mayusculas = Path.Combine(NuevaCasa(), "FARO.MMB")
+        File.Copy(fichero, mayusculas)
+        Programa.Responder(mayusculas)
+        Programa.Ui(Sub()
+                        f.TabControlPrincipal.SelectedTab = f.tabConfiguracion
+                        f.mnuAbrir.PerformClick()
+                        Assert.Same(f.tabMMB02, f.TabControlPrincipal.SelectedTab)
                     End Sub)
         Assert.Empty(Programa.Mensajes)
         ' Without a unit ID the check fails: Guardar asks (1005), saves on Yes and stops on No.
@@ -430,12 +441,22 @@ Public Class ProgramaTests
 
     ' Closing the progress panel while an ER remote command waits for an answer that never comes
     ' (the MMB01 beacon BOYA3 does not answer code 05) ends the wait at once, with no timeout
-    ' message.
+    ' message. On a Config MMB02 read, which BOYA3 does not answer either, it also stops the
+    ' frames still to send.
     <Fact>
     Public Sub A10_Cerrar_el_panel_de_progreso_aborta_la_espera()
         Dim f = Programa.Formulario
         Programa.Conectar()
         Programa.Responder()
+        ' Closes the panel 300 ms after the wait has begun.
+        Dim cerrarPanel = Sub()
+                              Dim reloj As New Windows.Forms.Timer With {.Interval = 300}
+                              AddHandler reloj.Tick, Sub()
+                                                         reloj.Stop()
+                                                         f.btnCerrarBarraProgreso.PerformClick()
+                                                     End Sub
+                              reloj.Start()
+                          End Sub
         Dim tiempo = Diagnostics.Stopwatch.StartNew()
         Programa.Ui(Sub()
                         f.nudtimeOutRadio.Value = 8000
@@ -444,18 +465,29 @@ Public Class ProgramaTests
                         f.txtTelemandoNombre.Text = "BOYA3"
                         f.txtTelemandoNumero.Text = "3"
                         f.jrbTelemandoSD1ON.Checked = True
-                        Dim reloj As New Windows.Forms.Timer With {.Interval = 300}
-                        AddHandler reloj.Tick, Sub()
-                                                   reloj.Stop()
-                                                   f.btnCerrarBarraProgreso.PerformClick()
-                                               End Sub
-                        reloj.Start()
+                        cerrarPanel()
                         f.btnTelemandoEnviar_MTU300.PerformClick()
                         f.nudtimeOutRadio.Value = 1500
                     End Sub)
         Assert.True(tiempo.ElapsedMilliseconds < 4000, tiempo.ElapsedMilliseconds & " ms")
         Assert.Empty(Programa.Mensajes)
         Assert.False(Programa.Ui(Function() f.pnlBarraProgreso.Visible))
+        Dim enviadas = Programa.Ui(Function()
+                                       f.nudtimeOutRadio.Value = 8000
+                                       f.TabControlPrincipal.SelectedTab = f.tabMMB02
+                                       f.chkmmbConexionRS232.Checked = False
+                                       f.txtmmbIDFaro.Text = "BOYA3"
+                                       f.nudmmbNumDispositivoRed.Value = 3
+                                       f.chkActivarLog.Checked = True
+                                       f.rtxtLog.Clear()
+                                       cerrarPanel()
+                                       f.btnMMBLeerParametros.PerformClick()
+                                       f.nudtimeOutRadio.Value = 1500
+                                       f.chkActivarLog.Checked = False
+                                       Return Split(f.rtxtLog.Text, ">> OUT >>").Length - 1
+                                   End Function)
+        Assert.Equal(1, enviadas)
+        Assert.Empty(Programa.Mensajes)
     End Sub
 
     ' A new empty folder under this run's HOME (tests/run removes it), as a HOME of its own or
