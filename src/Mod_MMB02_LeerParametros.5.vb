@@ -54,9 +54,9 @@ Partial Module Mod_MMB02_LeerParametros
                     Dim strNumeroDestino As String = ""
 
                     If frmMain.chkmmbEstadoConexionRS232.CheckState = CheckState.Checked Then
-                        ' With connection type 1, the direct serial request is refused and the box
+                        ' Over TCP/IP, the direct serial request is refused and the box
                         ' is unchecked before leaving, so the next request goes by name or number.
-                        If mvarTipo_Conexion = 1 Then
+                        If mvarTipo_Conexion = frmMain.TipoConexion.TCPIP Then
                             MsgBox(mvarCadenasRecursos(1031), vbInformation)
                             frmMain.chkmmbEstadoConexionRS232.CheckState = CheckState.Unchecked
                             Exit Sub
@@ -127,7 +127,7 @@ Partial Module Mod_MMB02_LeerParametros
                     Dim strNumeroDestino As String = ""
 
                     If frmMain.chkmmbEstadoConexionRS232.CheckState = CheckState.Checked Then
-                        If mvarTipo_Conexion = 1 Then
+                        If mvarTipo_Conexion = frmMain.TipoConexion.TCPIP Then
                             MsgBox(mvarCadenasRecursos(1031), vbInformation)
                             frmMain.chkmmbEstadoConexionRS232.CheckState = CheckState.Unchecked
                             Exit Sub

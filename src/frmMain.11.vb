@@ -231,9 +231,9 @@ Partial Public Class frmMain             'SEGUNDA PARTE DEL FORMULARIO
         MTU300_PeticionEstadoBaliza()
         MostrarBarraProgreso(False)
 
-        ' On the RS-232 option or connection type 1, the boxes get back the values typed before
+        ' On the RS-232 option or a TCP/IP connection, the boxes get back the values typed before
         ' the request, and whatever the request wrote into them is dropped.
-        If chkMtu300EstadoConexion232.Checked Or mvarTipo_Conexion = 1 Then
+        If chkMtu300EstadoConexion232.Checked Or mvarTipo_Conexion = TipoConexion.TCPIP Then
             txtEstadoNombre.Text = msuarioNombre
             txtEstadoNumero.Text = muestraNumero
         End If
@@ -249,7 +249,7 @@ Partial Public Class frmMain             'SEGUNDA PARTE DEL FORMULARIO
         MostrarBarraProgreso(False)
 
         ' The typed values are restored on the same connection types as the beacon status button.
-        If chkMtu300EstadoConexion232.Checked Or mvarTipo_Conexion = 1 Then
+        If chkMtu300EstadoConexion232.Checked Or mvarTipo_Conexion = TipoConexion.TCPIP Then
             txtEstadoNombre.Text = msuarioNombre
             txtEstadoNumero.Text = muestraNumero
         End If

@@ -431,7 +431,7 @@ Partial Public Class frmMain
     Private Sub btnVerEstadoBaliza_MMB02_Click(sender As Object, e As EventArgs) Handles btnVerEstadoBaliza_MMB02.Click
 
         ' Name and number are captured before the request and put back afterwards for an RS232
-        ' link or connection type 1. The fields then keep what was typed, whatever the request
+        ' link or a TCP/IP connection. The fields then keep what was typed, whatever the request
         ' leaves there.
         Dim numb As String = txtMMBEstadoNombre.Text 'Probablemente llega desde el grid de estado (así que sólo ponemos ese numero de fila)
 
@@ -441,7 +441,7 @@ Partial Public Class frmMain
         MMB02_PeticionEstado_Baliza()
         Call MostrarBarraProgreso(False)
 
-        If chkmmbEstadoConexionRS232.Checked Or mvarTipo_Conexion = 1 Then
+        If chkmmbEstadoConexionRS232.Checked Or mvarTipo_Conexion = TipoConexion.TCPIP Then
             Me.txtMMBEstadoNombre.Text = numb
             Me.txtMMBEstadoNumero.Text = numr
         End If
@@ -458,7 +458,7 @@ Partial Public Class frmMain
         Call MostrarBarraProgreso(True)
         Call MMB02_PeticionEstado_EnMemoria_Baliza()
         Call MostrarBarraProgreso(False)
-        If chkmmbEstadoConexionRS232.Checked Or mvarTipo_Conexion = 1 Then
+        If chkmmbEstadoConexionRS232.Checked Or mvarTipo_Conexion = TipoConexion.TCPIP Then
             Me.txtMMBEstadoNombre.Text = numb
             Me.txtMMBEstadoNumero.Text = numr
         End If

@@ -247,9 +247,7 @@ Partial Public Class frmMain
             ' The button caption doubles as connection state: resource 132 means disconnected,
             ' resource 623 means connected.
             If btnConectar.Text = mvarCadenasRecursos(132) Then 'Conectar
-                ' These numbers must equal TipoConexion.COM and TipoConexion.TCPIP, or neither
-                ' branch below runs.
-                If rbnConexionCOM.Checked = True Then mvarTipo_Conexion = 0 Else mvarTipo_Conexion = 1
+                If rbnConexionCOM.Checked = True Then mvarTipo_Conexion = TipoConexion.COM Else mvarTipo_Conexion = TipoConexion.TCPIP
                 If mvarTipo_Conexion = TipoConexion.COM Then
                     If Len(JCBoxComs.SelectedItem) = 0 Then
                         MsgBox(mvarCadenasRecursos(1001), MsgBoxStyle.Information)
