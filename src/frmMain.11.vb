@@ -224,8 +224,8 @@ Partial Public Class frmMain             'SEGUNDA PARTE DEL FORMULARIO
 
     Private Sub btnVerEstadoBaliza_MTU300_Click(sender As Object, e As EventArgs) Handles btnVerEstadoBaliza_MTU300.Click
         ' The typed name and number are kept so they can be put back below.
-        Dim msuarioNombre As String = txtEstadoNombre.Text
-        Dim muestraNumero As String = txtEstadoNumero.Text
+        Dim nombreBaliza As String = txtEstadoNombre.Text
+        Dim numeroBaliza As String = txtEstadoNumero.Text
 
         MostrarBarraProgreso(True)
         MTU300_PeticionEstadoBaliza()
@@ -234,14 +234,14 @@ Partial Public Class frmMain             'SEGUNDA PARTE DEL FORMULARIO
         ' On the RS-232 option or a TCP/IP connection, the boxes get back the values typed before
         ' the request, and whatever the request wrote into them is dropped.
         If chkMtu300EstadoConexion232.Checked Or mvarTipo_Conexion = TipoConexion.TCPIP Then
-            txtEstadoNombre.Text = msuarioNombre
-            txtEstadoNumero.Text = muestraNumero
+            txtEstadoNombre.Text = nombreBaliza
+            txtEstadoNumero.Text = numeroBaliza
         End If
     End Sub
 
     Private Sub btnMTU300EstadoTransceiver_Click(sender As Object, e As EventArgs) Handles btnMTU300EstadoTransceiver.Click
-        Dim msuarioNombre As String = txtEstadoNombre.Text
-        Dim muestraNumero As String = txtEstadoNumero.Text
+        Dim nombreBaliza As String = txtEstadoNombre.Text
+        Dim numeroBaliza As String = txtEstadoNumero.Text
 
         MostrarBarraProgreso(True)
 
@@ -250,8 +250,8 @@ Partial Public Class frmMain             'SEGUNDA PARTE DEL FORMULARIO
 
         ' The typed values are restored on the same connection types as the beacon status button.
         If chkMtu300EstadoConexion232.Checked Or mvarTipo_Conexion = TipoConexion.TCPIP Then
-            txtEstadoNombre.Text = msuarioNombre
-            txtEstadoNumero.Text = muestraNumero
+            txtEstadoNombre.Text = nombreBaliza
+            txtEstadoNumero.Text = numeroBaliza
         End If
 
 

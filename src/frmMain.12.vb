@@ -433,17 +433,17 @@ Partial Public Class frmMain
         ' Name and number are captured before the request and put back afterwards for an RS232
         ' link or a TCP/IP connection. The fields then keep what was typed, whatever the request
         ' leaves there.
-        Dim numb As String = txtMMBEstadoNombre.Text 'Probablemente llega desde el grid de estado (así que sólo ponemos ese numero de fila)
+        Dim nombreBaliza As String = txtMMBEstadoNombre.Text 'Probablemente llega desde el grid de estado (así que sólo ponemos ese numero de fila)
 
-        Dim numr As String = txtMMBEstadoNumero.Text
+        Dim numeroBaliza As String = txtMMBEstadoNumero.Text
 
         Call MostrarBarraProgreso(True)
         MMB02_PeticionEstado_Baliza()
         Call MostrarBarraProgreso(False)
 
         If chkmmbEstadoConexionRS232.Checked Or mvarTipo_Conexion = TipoConexion.TCPIP Then
-            Me.txtMMBEstadoNombre.Text = numb
-            Me.txtMMBEstadoNumero.Text = numr
+            Me.txtMMBEstadoNombre.Text = nombreBaliza
+            Me.txtMMBEstadoNumero.Text = numeroBaliza
         End If
 
     End Sub
@@ -451,16 +451,16 @@ Partial Public Class frmMain
     Private Sub btnVerEstadoMemoriaBal_MMB02_Click(sender As Object, e As EventArgs) Handles btnVerEstadoMemoriaBal_MMB02.Click
 
         ' Same capture and restore as for the beacon status request.
-        Dim numb As String = txtMMBEstadoNombre.Text 'Probablemente llega desde el grid de estado (así que sólo ponemos ese numero de fila)
+        Dim nombreBaliza As String = txtMMBEstadoNombre.Text 'Probablemente llega desde el grid de estado (así que sólo ponemos ese numero de fila)
 
-        Dim numr As String = txtMMBEstadoNumero.Text
+        Dim numeroBaliza As String = txtMMBEstadoNumero.Text
 
         Call MostrarBarraProgreso(True)
         Call MMB02_PeticionEstado_EnMemoria_Baliza()
         Call MostrarBarraProgreso(False)
         If chkmmbEstadoConexionRS232.Checked Or mvarTipo_Conexion = TipoConexion.TCPIP Then
-            Me.txtMMBEstadoNombre.Text = numb
-            Me.txtMMBEstadoNumero.Text = numr
+            Me.txtMMBEstadoNombre.Text = nombreBaliza
+            Me.txtMMBEstadoNumero.Text = numeroBaliza
         End If
     End Sub
 
