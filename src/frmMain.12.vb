@@ -486,12 +486,12 @@ Partial Public Class frmMain
             ' lines are skipped below, so the extra breaks send nothing.
             txtTramasdePruebas.Text = txtTramasdePruebas.Text & vbNewLine ' Here I add a NewLine to have a complete last line
             ' A line typed with Enter ends in LF alone under Mono, in CR LF under Windows.
-            Dim aim() As String = Split(txtTramasdePruebas.Text.Replace(vbCr, ""), vbLf)
+            Dim lineas() As String = Split(txtTramasdePruebas.Text.Replace(vbCr, ""), vbLf)
 
             ' Each non-empty line is sent as its own frame, in the order it appears.
-            For i As Integer = 0 To aim.Length - 1
-                If aim(i).Length > 0 Then
-                    EnviarTrama(aim(i))
+            For i As Integer = 0 To lineas.Length - 1
+                If lineas(i).Length > 0 Then
+                    EnviarTrama(lineas(i))
                 End If
             Next
 
