@@ -278,12 +278,13 @@ Partial Public Class frmMain
 
                     Dim mvarDir As String
                     ' When the chosen favourite holds "host:port", only the part before the last
-                    ' ':' ahead of the first space is used; for example, "equipo:5000 - Casa"
-                    ' gives "equipo". The port always comes from nudConexionPuerto.
+                    ' ':' ahead of the first space (or in the whole text, with no space) is used;
+                    ' "equipo:5000 - Casa" and "equipo:5000" both give "equipo". The port always
+                    ' comes from nudConexionPuerto.
                     If InStr(CStr(cboxListaIPsFavoritas.SelectedItem), ":") = 0 Then
                         mvarDir = cboxListaIPsFavoritas.Text
                     Else
-                        mvarDir = Mid(cboxListaIPsFavoritas.Text, 1, InStrRev(cboxListaIPsFavoritas.Text, ":", InStr(cboxListaIPsFavoritas.Text & " ", " ")) - 1)
+                        mvarDir = Mid(cboxListaIPsFavoritas.Text, 1, InStrRev(cboxListaIPsFavoritas.Text, ":", If(InStr(cboxListaIPsFavoritas.Text, " ") > 0, InStr(cboxListaIPsFavoritas.Text, " "), -1)) - 1)
                     End If
                     Dim mvarPuerto As Integer = nudConexionPuerto.Value
                     If ConectarTcp(mvarDir, mvarPuerto) Then
