@@ -364,10 +364,9 @@ Partial Public Class frmMain
 
             If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-                ' Append mode is used, so choosing an existing file adds this RTF after its
-                ' current content instead of replacing it. The content is RTF markup even though
-                ' the filter offers .doc.
-                Dim Fichero As New IO.StreamWriter(SaveFileDialog1.FileName, True)
+                ' An existing file is replaced. The content is RTF markup even though the filter
+                ' offers .doc.
+                Dim Fichero As New IO.StreamWriter(SaveFileDialog1.FileName, False)
                 Fichero.Write(rtxtLog.Rtf)
 
                 Fichero.Close()

@@ -110,8 +110,10 @@ Public NotInheritable Class Programa
         Return Nothing
     End Function
 
+    ' Only the newest open dialog is answered: one opened by another (a file dialog's overwrite
+    ' question) is the one waiting.
     Private Shared Sub ContestarDialogos(sender As Object, e As EventArgs)
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToArray()
             If TypeOf f Is Transceiver.frmMain OrElse Not f.Visible OrElse Not f.Modal Then Continue For
             Dim dialogo = TryCast(f.GetType().GetField("owner", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(f), FileDialog)
             If TypeOf f Is Transceiver.AcercaDe Then
@@ -136,7 +138,8 @@ Public NotInheritable Class Programa
                     CType(campo("cancelButton"), Button).PerformClick()
                 Else
                     CType(campo("fileNameComboBox"), ComboBox).Text = CStr(respuesta)
-                    CType(campo("openSaveButton"), Button).PerformClick()
+                    ' Clicked after this tick, so that an overwrite question it opens is answered too.
+                    f.BeginInvoke(New Action(AddressOf CType(campo("openSaveButton"), Button).PerformClick))
                 End If
             Else
                 Dim respuesta = Siguiente(Of String)()
@@ -145,6 +148,7 @@ Public NotInheritable Class Programa
                 Dim boton = Todos(f).OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = If(respuesta Is Nothing, DialogResult.Cancel, DialogResult.OK))
                 If boton IsNot Nothing Then boton.PerformClick() Else f.DialogResult = If(respuesta Is Nothing, DialogResult.Cancel, DialogResult.OK)
             End If
+            Exit For
         Next
     End Sub
 

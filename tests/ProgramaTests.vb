@@ -305,6 +305,8 @@ Public Class ProgramaTests
                         f.chkAlmacenarEnFichero.Checked = False
                     End Sub)
         Assert.Contains("Error de Checksum en '$MT300,21,2*00'", File.ReadAllText(Path.Combine(carpeta, "log.txt")))
+        ' Exporting over an existing file replaces it.
+        File.WriteAllText(Path.Combine(carpeta, "log.doc"), "viejo")
         Programa.Responder(Path.Combine(carpeta, "log.doc"))
         Programa.Ui(Sub()
                         f.btnExportarLogADoc.PerformClick()
