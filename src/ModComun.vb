@@ -185,9 +185,6 @@ Partial Module ModComun
                 If TypeOf ctrl Is Panel Then
                     RecorrerSubControl(ctrl, mensaje)
                 End If
-                If TypeOf ctrl Is GroupBox Then
-                    RecorrerSubControl(ctrl, mensaje)
-                End If
                 If TypeOf ctrl Is CheckBox Then
                     mensaje = mensaje & "#" & nombreControl & "#" & visibleCtrl & "#" & ctrl.checked.ToString & vbNewLine
                 End If
