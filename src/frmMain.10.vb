@@ -287,10 +287,10 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Works from the last CR in DatosIn, not the first. It returns the text from the last "$"
-    ''' before that CR up to the CR, and drops everything through the CR from DatosIn, so earlier
-    ''' complete frames in the same buffer are discarded. Example: "$A1" &amp; vbCr &amp; "$B2"
-    ''' &amp; vbCr &amp; "$C" returns "$B2" and leaves "$C".
+    ''' Works from the first CR in DatosIn. It returns the text from the last "$" before that CR
+    ''' up to the CR, and drops everything through the CR from DatosIn, so later frames stay for
+    ''' the next call. Example: "$A1" &amp; vbCr &amp; "$B2" &amp; vbCr &amp; "$C" returns "$A1" and
+    ''' leaves "$B2" &amp; vbCr &amp; "$C".
     ''' </summary>
     Private Function DeterminarTrama(ByRef DatosIn As String) As String
         Try
@@ -302,7 +302,7 @@ Partial Public Class frmMain
             Dim PrimerDollar As Long = 0
             Dim Trama As String = ""
 
-            PrimerReturn = InStrRev(DatosIn, vbCr)
+            PrimerReturn = InStr(DatosIn, vbCr)
 
             ' With no CR yet, only the text from the last "$" is kept so the rest of that frame
             ' can be appended later. With no "$" either, the buffer is emptied.
